@@ -1,0 +1,22 @@
+Public Class Question
+    ''' <summary>
+    ''' Set only by the Yes and No buttons. The default False also covers a window closed without a
+    ''' choice.
+    ''' </summary>
+    Public bYes As Boolean
+    Public bCaution As Boolean
+
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdYes.Click
+        bYes = True
+        Me.Close()
+    End Sub
+
+    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNo.Click
+        bYes = False
+        Me.Close()
+    End Sub
+
+    Private Sub Question_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    End Sub
+
+End Class
