@@ -38,8 +38,8 @@ Public Class frmImport
         ' The empty Catch leaves the default combos unselected when the stored default ids cannot
         ' be set.
         Try
-            cboCat.SelectedValue = giDefaultCatUID
-            cboPay.SelectedValue = giDefaultTypeUID
+            cboCat.SelectedValue = glCatUID
+            cboPay.SelectedValue = glPayUID
         Catch
         End Try
 
@@ -508,7 +508,7 @@ Public Class frmImport
                         .Parameters.AddWithValue("@Business", CInt(sBusiness.Replace("True", "1").Replace("False", "0")))
                         .Parameters.AddWithValue("@TaxDed", CInt(sTaxDed.Replace("True", "1").Replace("False", "0")))
                         ' Apostrophes are removed and the note is cut to 96 characters.
-                        .Parameters.AddWithValue("@Note", Left(sNote.Replace("'", ""), 96))
+                        .Parameters.AddWithValue("@Note", Strings.Left(sNote.Replace("'", ""), 96))
                         ' Every row of one run gets the same Imported date, today.
                         .Parameters.AddWithValue("@Imported", Format(Today, "yyyy/MM/dd"))
 

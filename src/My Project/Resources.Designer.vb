@@ -1,0 +1,24 @@
+Namespace My.Resources
+
+    ''' <summary>
+    ''' The program's own images (My Project\Resources.resx).
+    ''' </summary>
+    Friend Module Resources
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If resourceMan Is Nothing Then
+                    resourceMan = New Global.System.Resources.ResourceManager("ezTracker.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property info32() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("info32"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
