@@ -239,10 +239,7 @@ Partial Public Class frmMain
     txtBackup.Text = sfd.FileName
   End Sub
 
-  ''' <summary>
-  ''' Paint is also handled, so column layout is recomputed on every repaint, not only on resize.
-  ''' </summary>
-  Private Sub frmMain_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged, Me.Paint
+  Private Sub frmMain_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
     SetExpCols()
   End Sub
 

@@ -29,7 +29,7 @@ Public Class frmSort
             ListBox1.Items.Insert(newIndex, ListBox1.SelectedItem)
 
             ' Remove From old position
-            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+            ListBox1.Items.RemoveAt(newIndex + 2)
 
             ' Make the moved item selected
             ListBox1.SelectedIndex = newIndex
@@ -46,7 +46,7 @@ Public Class frmSort
             ListBox1.Items.Insert(newIndex, ListBox1.SelectedItem)
 
             ' Remove From old location
-            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+            ListBox1.Items.RemoveAt(newIndex - 2)
 
             ' Make the moved item selected
             ListBox1.SelectedIndex = newIndex - 1

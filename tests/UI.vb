@@ -15,6 +15,7 @@ Public Module UI
     Public bAnswerYes As Boolean = True
     Public sFileName As String = ""
     Public OnDialog As Action(Of Form)
+    Private exDialog As Exception
 
     ' the program's default form instances, as its own code reaches them
     Friend ReadOnly Property Forms As Global.ezTracker.My.MyProject.MyForms
@@ -48,6 +49,8 @@ Public Module UI
                                                exErr = ex
                                            End Try
                                        End Sub))
+        If exErr Is Nothing Then exErr = exDialog
+        exDialog = Nothing
         If exErr IsNot Nothing Then Throw New Exception(exErr.Message, exErr)
     End Sub
 
@@ -55,6 +58,20 @@ Public Module UI
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             If Not f.Visible OrElse Not f.Modal OrElse oHandled.Contains(f) Then Continue For
             oHandled.Add(f)
+            AddHandler f.VisibleChanged, AddressOf Forget
+            ' answered from the message loop, not from this tick, so dialogs it opens are answered too
+            oHost.BeginInvoke(New MethodInvoker(Sub() Answer(f)))
+        Next
+    End Sub
+
+    ' a dialog shown again is answered again
+    Private Sub Forget(ByVal sender As Object, ByVal e As EventArgs)
+        oHandled.Remove(DirectCast(sender, Form))
+        RemoveHandler DirectCast(sender, Form).VisibleChanged, AddressOf Forget
+    End Sub
+
+    Private Sub Answer(ByVal f As Form)
+        Try
             If TypeOf f Is Alert Then
                 Messages.Add(DirectCast(f, Alert).lblMsg.Text)
                 DirectCast(f, Alert).cmdOK.PerformClick()
@@ -66,13 +83,15 @@ Public Module UI
                 If bAnswerYes Then DirectCast(f, Question).cmdYes.PerformClick() Else DirectCast(f, Question).cmdNo.PerformClick()
             ElseIf TypeOf f Is FlashMsg Then
                 Messages.Add(DirectCast(f, FlashMsg).sMsg)
-            ElseIf f.GetType.Name.Contains("FileDialog") Then
+            ElseIf f.GetType.Name = "DialogForm" Then
                 AnswerFileDialog(f)
             ElseIf OnDialog IsNot Nothing Then
                 OnDialog(f)
             End If
-        Next
-        oHandled.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
+        Catch ex As Exception
+            exDialog = ex
+            f.Close()
+        End Try
     End Sub
 
     ''' <summary>
