@@ -395,7 +395,7 @@ Public Class frmImport
             Me.Cursor = Cursors.WaitCursor
             PB.Visible = True
             PB.Minimum = 0
-            PB.Maximum = MergeGrid.RowCount - 1
+            PB.Maximum = MergeGrid.RowCount
             PB.Value = 0
             PB.Refresh()
             Call Wait(100)
