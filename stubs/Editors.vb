@@ -66,6 +66,10 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Property IsPopupCalendarOpen As Boolean
         Public Property Style As eDotNetBarStyle
 
+        Public Sub New()
+            MyBase.Format = DateTimePickerFormat.Short
+        End Sub
+
         Public Shadows Property Format As eDateTimePickerFormat
             Get
                 Return If(MyBase.Format = DateTimePickerFormat.Custom, eDateTimePickerFormat.Custom, eDateTimePickerFormat.Short)

@@ -134,6 +134,10 @@ Public Module UI
         Messages.Clear()
         bAnswerYes = True
         OnDialog = Nothing
+        ' the files installed beside the program, where this test host's Application.StartupPath is
+        For Each sShipped As String In {"logo.png", "UsersManual.PDF"}
+            If Not File.Exists(Path.Combine(Application.StartupPath, sShipped)) Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, sShipped), Path.Combine(Application.StartupPath, sShipped))
+        Next
         StartUp()
         Forms.frmMain.Show()
         Application.DoEvents()
