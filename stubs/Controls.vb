@@ -104,7 +104,7 @@ Namespace DevComponents.DotNetBar
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
-            Using sf As New StringFormat With {.Alignment = Style.Alignment, .LineAlignment = StringAlignment.Center}, br As New SolidBrush(ForeColor)
+            Using sf As New StringFormat With {.Alignment = Style.Alignment, .LineAlignment = Style.LineAlignment}, br As New SolidBrush(ForeColor)
                 e.Graphics.DrawString(Text, Font, br, ClientRectangle, sf)
             End Using
         End Sub
