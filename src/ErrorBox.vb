@@ -1,7 +1,12 @@
+''' <summary>
+''' An Alert for errors: the message shows in red.
+''' </summary>
 Public Class ErrorBox
+    Inherits Alert
 
-    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        Me.Close()
+    Public Sub New()
+        lblMsg.ForeColor = Color.Firebrick
+        Text = "Error"
     End Sub
 
 End Class

@@ -72,12 +72,9 @@ Public Module UI
 
     Private Sub Answer(ByVal f As Form)
         Try
-            If TypeOf f Is Alert Then
+            If TypeOf f Is Alert Then ' ErrorBox too
                 Messages.Add(DirectCast(f, Alert).lblMsg.Text)
                 DirectCast(f, Alert).cmdOK.PerformClick()
-            ElseIf TypeOf f Is ErrorBox Then
-                Messages.Add(DirectCast(f, ErrorBox).lblMsg.Text)
-                DirectCast(f, ErrorBox).cmdOK.PerformClick()
             ElseIf TypeOf f Is Question Then
                 Messages.Add(DirectCast(f, Question).lblMsg.Text)
                 If bAnswerYes Then DirectCast(f, Question).cmdYes.PerformClick() Else DirectCast(f, Question).cmdNo.PerformClick()
