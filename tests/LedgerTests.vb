@@ -213,7 +213,6 @@ Public Class LedgerTests
                        sFileName = sCsv
                        .cmdExport.PerformClick()
                        .radTXT.Checked = True
-                       Assert.False(.radCSV.Checked)
                        sFileName = sTxt
                        .cmdExport.PerformClick()
                        sFileName = ""

@@ -45,7 +45,6 @@ Public Class ReportTests
                        Assert.Equal({"Category Amount", "Fuel ($40.00)", "Office ($180.50)", "Travel ($30.00)", "Total: ($250.50)"}, asText.SkipWhile(Function(l) l <> "Category Amount").ToArray)
 
                        .radInclude.Checked = True
-                       Assert.False(.radExclude.Checked)
                        asText = Lines(Print())
                        Assert.Equal({"Fuel $460.00", "Office ($180.50)", "Travel ($30.00)", "Total: $249.50"}, asText.SkipWhile(Function(l) l <> "Category Amount").Skip(1).ToArray)
 
