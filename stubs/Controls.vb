@@ -125,6 +125,7 @@ Namespace DevComponents.DotNetBar
                 Return oItems.SubItems
             End Get
         End Property
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

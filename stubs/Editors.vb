@@ -102,6 +102,7 @@ Namespace DevComponents.Editors.DateTimeAdv
             bEmpty = False
             MyBase.OnValueChanged(e)
         End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

@@ -15,10 +15,6 @@ Namespace DevComponents.DotNetBar
         Public Property Parent As BaseItem
         Public ReadOnly Property SubItems As New SubItemsCollection(Me)
         Public Event Click As EventHandler
-
-        Public Sub RaiseClick()
-            RaiseEvent Click(Me, EventArgs.Empty)
-        End Sub
     End Class
 
     Public Class SubItemsCollection

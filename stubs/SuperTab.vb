@@ -153,6 +153,7 @@ Namespace DevComponents.DotNetBar
             ' The strip docks before the panels, so it stays last in the collection.
             If e.Control IsNot pnlStrip Then pnlStrip.SendToBack()
         End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
