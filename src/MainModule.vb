@@ -74,6 +74,7 @@ Public Module MainModule
             gbCategory = (giCatUID <> 0)
             gbPayType = (giPayUID <> 0)
             gbNote = (gsKeyWord <> "")
+            gbOptions = (gbBusiness Or gbTaxDed)
 
             iWidth = CInt(rd("Width"))
             If iWidth > 0 Then

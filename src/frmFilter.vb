@@ -330,6 +330,7 @@ Public Class frmFilter
                 MainModule.gbPayType = chkPayType.Value
                 MainModule.gbBusiness = chkBusiness.Checked
                 MainModule.gbTaxDed = Me.chkDeduct.Checked
+                MainModule.gbAndOr = sbAndOr.Value
                 MainModule.gbPositives = chkPositives.Value
 
                 MainModule.gbNote = chkNote.Value

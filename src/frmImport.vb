@@ -685,6 +685,7 @@ Public Class frmImport
 
                     End With
                     frmMain.Saved()
+                    frmKeyWords.LoadKeyWords()
                 Catch ex As Exception
                 End Try
 

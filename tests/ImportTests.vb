@@ -125,11 +125,12 @@ Public Class ImportTests
     <Fact>
     Public Sub RulesAreAddedChangedAndDeletedAndImportPanelRefusesDuplicates()
         Dim sFile As String = StatementFile(STATEMENT)
+        Dim bImported As Boolean
         UI.Run(Sub()
                    StartProgram()
                    AddSampleData()
                    OnDialog = Sub(f)
-                                  If TypeOf f Is frmImport Then
+                                  If TypeOf f Is frmImport AndAlso Not bImported Then
                                       Dim fi As frmImport = DirectCast(f, frmImport)
                                       LoadStatement(fi, sFile)
                                       fi.txtKeyWord.Text = "COFFEE"
@@ -138,8 +139,12 @@ Public Class ImportTests
                                       fi.chkBusiness.Checked = True
                                       fi.cmdSaveCat.PerformClick()
                                       fi.cmdSaveCat.PerformClick()
-                                      fi.ButtonX1.PerformClick()
-                                      fi.cmdClose.PerformClick()
+                                      ' the import run from this form applies the rule just saved
+                                      bImported = True
+                                      fi.cmdImport.PerformClick()
+                                  ElseIf TypeOf f Is frmImport Then
+                                      DirectCast(f, frmImport).ButtonX1.PerformClick()
+                                      DirectCast(f, frmImport).cmdClose.PerformClick()
                                   Else
                                       Dim fk As frmKeyWords = DirectCast(f, frmKeyWords)
                                       fk.cmdAddCat.PerformClick()
@@ -156,6 +161,8 @@ Public Class ImportTests
                                       fk.cmdClose.PerformClick()
                                   End If
                               End Sub
+                   Forms.frmMain.ButtonX3.PerformClick()
+                   Assert.Equal("2026/01/17|1|1|-4.5|1|0|" & Format(Today, "yyyy/MM/dd"), Imported("Coffee shop"))
                    Forms.frmMain.ButtonX3.PerformClick()
                    Assert.Contains("Duplicate rule", Messages)
                    Assert.Contains("Delete selected Keyword?", Messages)

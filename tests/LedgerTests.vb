@@ -130,9 +130,10 @@ Public Class LedgerTests
 
     <Fact>
     Public Sub FilterBuildsFlagKeywordAndDepositClausesAndRejectsInvertedDates()
-        Dim bStillOpen As Boolean
+        Dim bStillOpen, bOptions As Boolean
         UI.Run(Sub()
                    StartProgram()
+                   Dim sFolder As String = gsAppData
                    AddSampleData()
                    Exec("UPDATE Expenses SET Business=1, Note='O''Neil desk' WHERE Note='Desk lamp'")
                    Forms.frmMain.LoadHist()
@@ -159,6 +160,20 @@ Public Class LedgerTests
                    Assert.Contains("WHERE (DatePaid >= '2026/01/01' AND DatePaid <= '2026/02/28') AND (Business=1 AND TaxDed=1)", gsFilter)
                    Assert.Contains("AND Instr(Upper(exp.Note),'O''NEIL') <> 0", gsFilter)
                    Assert.Equal("1", Forms.frmMain.dblRecords.Text)
+
+                   ' opened again and Set unchanged it keeps AND; after a restart it keeps Options
+                   OnDialog = Sub(f) DirectCast(f, frmFilter).Save.PerformClick()
+                   Forms.frmMain.cmdFilter.PerformClick()
+                   Assert.Contains("(Business=1 AND TaxDed=1)", gsFilter)
+                   Forms.frmMain.Close()
+                   StartProgram(sFolder)
+                   OnDialog = Sub(f)
+                                  bOptions = DirectCast(f, frmFilter).chkOptions.Value
+                                  DirectCast(f, frmFilter).Save.PerformClick()
+                              End Sub
+                   Forms.frmMain.cmdFilter.PerformClick()
+                   Assert.True(bOptions)
+                   Assert.Contains("TaxDed=1", gsFilter)
 
                    OnDialog = Sub(f)
                                   Dim ff As frmFilter = DirectCast(f, frmFilter)
