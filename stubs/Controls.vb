@@ -258,6 +258,16 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class ComboBoxEx
         Inherits ComboBox
         Public Property Style As eDotNetBarStyle
+
+        ''' <summary>
+        ''' An owner-drawn list shows each item's text as the box does, the selected one highlighted.
+        ''' </summary>
+        Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
+            e.DrawFocusRectangle()
+            MyBase.OnDrawItem(e)
+        End Sub
     End Class
 
     Public Class DataGridViewX
@@ -280,6 +290,13 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class ReflectionLabel
         Inherits Label
         Public Property BackgroundStyle As New ElementStyle
+
+        ''' <summary>
+        ''' The suite renders the text's markup; here it shows as plain text without its tags.
+        ''' </summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            TextRenderer.DrawText(e.Graphics, System.Text.RegularExpressions.Regex.Replace(Text, "<[^>]*>", ""), Font, ClientRectangle, ForeColor, TextFormatFlags.Left)
+        End Sub
     End Class
 
     Public Class ReflectionImage
@@ -316,6 +333,8 @@ Namespace DevComponents.DotNetBar
         Public Sub New(ByVal owner As Control, ByVal sText As String, ByVal onClick As Action)
             btn = New Button With {.Text = sText, .Dock = DockStyle.Right, .Width = 24, .Visible = False, .Cursor = Cursors.Default}
             AddHandler btn.Click, Sub() onClick()
+            ' the caption is drawn here too, as the box is lower than a button's own text area
+            AddHandler btn.Paint, Sub(sender, e) TextRenderer.DrawText(e.Graphics, sText, btn.Font, btn.ClientRectangle, btn.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
             owner.Controls.Add(btn)
         End Sub
 
