@@ -12,10 +12,6 @@ Public Class ImportTests
         Return sFile
     End Function
 
-    Private Sub ClickButtonCustom(ByVal txt As Control, ByVal sText As String)
-        txt.Controls.OfType(Of Button).First(Function(b) b.Text = sText).PerformClick()
-    End Sub
-
     ''' <summary>
     ''' Chooses the file and its columns in the import form, Office/Visa as defaults.
     ''' </summary>

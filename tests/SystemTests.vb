@@ -1,8 +1,4 @@
 Public Class SystemTests
-    Private Sub ClickButtonCustom(ByVal txt As Control, ByVal sText As String)
-        txt.Controls.OfType(Of Button).First(Function(b) b.Text = sText).PerformClick()
-    End Sub
-
     Private Function Names(ByVal grid As DataGridView) As String
         Return String.Join(",", grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value.ToString))
     End Function

@@ -140,6 +140,13 @@ Public Module UI
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Clicks the TextBoxX button with the given caption.
+    ''' </summary>
+    Public Sub ClickButtonCustom(ByVal txt As Control, ByVal sText As String)
+        txt.Controls.OfType(Of Button).First(Function(b) b.Text = sText).PerformClick()
+    End Sub
+
     Public Sub Exec(ByVal sSQL As String)
         Using cmd As New SQLiteCommand(sSQL, cnl)
             cmd.ExecuteNonQuery()
