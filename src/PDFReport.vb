@@ -219,7 +219,8 @@ Public Class PDFReport
 
                         write(cb, sline, j + 300, iTopMargin, iFont, 10, True)
 
-                        dTotal = dTotal + sline
+                        ' Rows labelled as totals are not added again.
+                        If cvdv.Item(i)(0).ToString <> "Total:" Then dTotal = dTotal + sline
                         iTopMargin = iTopMargin - 14
                         iRow = iRow + 1
                     Next i
@@ -251,7 +252,7 @@ Public Class PDFReport
                                     & "you have a version of Acrobat Reader installed.")
                 End Try
             Catch ex As Exception
-                'nothing
+                frmMain.ErrMsg(ex)
             End Try
         End If
     End Sub
@@ -278,8 +279,8 @@ Public Class PDFReport
     End Sub
 
     ''' <summary>
-    ''' Builds the temporary file name from the current time to the second, trying up to ten times
-    ''' to find a name that does not exist yet.
+    ''' Builds the temporary file name from the current time to the second and the try's number,
+    ''' trying up to ten times to find a name that does not exist yet.
     ''' </summary>
     Private Function GetTmpFileName() As String
         Dim strTmpFile, strTest As String
@@ -290,7 +291,7 @@ Public Class PDFReport
         For i = 1 To 10
             'come up with a random file name using the local temp directory
             strTmpFile = System.IO.Path.GetTempPath & "\"
-            strTmpFile = strTmpFile & "ezT" & Format(Now, "MMddyyyyhhmmss") & ".pdf"
+            strTmpFile = strTmpFile & "ezT" & Format(Now, "MMddyyyyHHmmss") & "_" & i & ".pdf"
             If System.IO.File.Exists(strTmpFile) = False Then
                 Exit For
             End If
@@ -495,6 +496,17 @@ Public Class PDFReport
                         'ignore possible out of range exceptions
                     End Try
                 Next i
+                ' The closing subtotal and total need 43 points above the page number; with less
+                ' room left they go to a new page.
+                If iTopMargin < 43 Then
+                    cb.SetFontAndSize(f_cb, 8)
+                    cb.ShowTextAligned(0, "Page: " & CStr(iPageNum), iCol, 8, 0)
+                    cb.EndText()
+                    document.NewPage()
+                    iPageNum = iPageNum + 1
+                    iTopMargin = 585
+                    cb.BeginText()
+                End If
                 ' Subtotal for the last group, which the loop never writes because it has no
                 ' following row to compare against.
                 cb.SetFontAndSize(f_cb, 8)
@@ -532,7 +544,7 @@ Public Class PDFReport
                                 & "you have a version of Acrobat Reader installed.")
             End Try
         Catch ex As Exception
-            'nothing
+            frmMain.ErrMsg(ex)
         End Try
     End Sub
 

@@ -24,8 +24,9 @@ Public Class frmFilter
         chkCategory_CheckedChanged(Nothing, Nothing)
         chkPayType_CheckedChanged(Nothing, Nothing)
 
-        dtStart.Value = CDate(gsStartDate)
-        dtEnd.Value = CDate(gsEndDate)
+        ' A filter Set without a date range, over no rows, leaves the dates empty.
+        If gsStartDate <> "" Then dtStart.Value = CDate(gsStartDate)
+        If gsEndDate <> "" Then dtEnd.Value = CDate(gsEndDate)
 
         chkBusiness.Checked = gbBusiness
         chkDeduct.Checked = gbTaxDed
@@ -366,6 +367,7 @@ Public Class frmFilter
                 Me.Close()
             End If
         Catch ex As Exception
+            frmMain.ErrMsg(ex)
         End Try
     End Sub
 

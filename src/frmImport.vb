@@ -517,13 +517,13 @@ Public Class frmImport
                     End With
 
                     iCount += 1
-                    cmdSQL.Dispose()
 
                 End If
 
             End If
         Catch ex As Exception
         End Try
+        cmdSQL.Dispose()
 
     End Sub
 
@@ -687,6 +687,7 @@ Public Class frmImport
                     frmMain.Saved()
                     frmKeyWords.LoadKeyWords()
                 Catch ex As Exception
+                    frmMain.ErrMsg(ex)
                 End Try
 
             Else

@@ -88,6 +88,8 @@ Public Class frmKeyWords
     End Sub
     Private Sub DataGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid.CurrentCellChanged
         Try
+            ' A rule chosen in the grid is edited, so the next save updates it.
+            bIsNew = False
             ' The grid is bound to dDV, so a grid row index addresses the same row in dDV.
             cboCat.SelectedValue = dDV(DataGrid.CurrentRow.Index)(2)
             cboPay.SelectedValue = dDV(DataGrid.CurrentRow.Index)(3)
@@ -160,9 +162,13 @@ Public Class frmKeyWords
                 chkBusiness.Checked = False
                 chkTaxDed.Checked = False
             Catch ex As Exception
+                ' A failed save keeps the entry and its mode in the editors.
+                frmMain.ErrMsg(ex)
+                cmd.Dispose()
+                Exit Sub
             End Try
-            ' These steps run after every save attempt. The next save is an update unless New is
-            ' pressed again or the reload finds no rules.
+            ' These steps run after every save. The next save is an update unless New is pressed
+            ' again or the reload finds no rules.
             cmd.Dispose()
             bIsNew = False
             LoadKeyWords()
@@ -174,6 +180,8 @@ Public Class frmKeyWords
             txtKeyWord.Text = ""
             cboCat.SelectedIndex = -1
             cboPay.SelectedIndex = -1
+            chkBusiness.Checked = False
+            chkTaxDed.Checked = False
             txtKeyWord.Focus()
         Catch ex As Exception
         End Try
@@ -210,11 +218,12 @@ Public Class frmKeyWords
     Private Sub frmKeyWords_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadKeyWords()
         ' Binding the grid can select its first row and fill the editors through
-        ' CurrentCellChanged. These lines clear them again.
+        ' CurrentCellChanged. These lines clear them again, for a new rule.
         cboCat.SelectedIndex = -1
         cboPay.SelectedIndex = -1
         txtKeyWord.Text = ""
         chkBusiness.Checked = False
         chkTaxDed.Checked = False
+        bIsNew = True
     End Sub
 End Class

@@ -41,23 +41,18 @@ Partial Public Class frmMain
 
     If gbDateRange = False Then gsStartDate = "" : gsEndDate = ""
 
-    ' Booleans concatenated here render as True/False text; the two Replace calls below turn them
-    ' into 1/0 for SQLite.
+    ' The switches are written as 1/0 for SQLite.
     sSQL = "UPDATE Config SET WindowState=" & iState & ", Top=" & iTop _
       & ", Left=" & iLeft & ", Width=" & iWidth & ", Height=" & iHeight _
       & ", Theme='" & gsAppTheme & "',DefaultCatUID=" & glCatUID.ToString & "," & vbCrLf _
       & "DefaultTypeUID=" & glPayUID.ToString & "," & vbCrLf _
       & "Filter=""" & Replace(gsFilter, """", """""") & """,StartDate='" & gsStartDate & "',EndDate='" & gsEndDate & "'," & vbCrLf _
-      & "Business=" & gbBusiness & "," & vbCrLf _
-      & "TaxDed=" & gbTaxDed & "," & vbCrLf _
+      & "Business=" & IIf(gbBusiness, 1, 0) & "," & vbCrLf _
+      & "TaxDed=" & IIf(gbTaxDed, 1, 0) & "," & vbCrLf _
       & "SearchFor='" & Replace(gsKeyWord, "'", "''") & "'," & vbCrLf _
-      & "Deposits=" & gbPositives & "," & vbCrLf _
+      & "Deposits=" & IIf(gbPositives, 1, 0) & "," & vbCrLf _
       & "CatUID=" & giCatUID.ToString & "," & vbCrLf _
       & "PayUID=" & giPayUID.ToString
-    ' This runs over the whole statement, so it also changes any True or False inside the filter
-    ' or search text.
-    sSQL = sSQL.Replace("True", "1")
-    sSQL = sSQL.Replace("False", "0")
 
     Try
       With cm
@@ -234,7 +229,7 @@ Partial Public Class frmMain
     Dim sfd As New SaveFileDialog
     With sfd
       .FileName = "ezTracker.bak"
-      .ShowDialog()
+      If .ShowDialog() <> DialogResult.OK Then Exit Sub
     End With
     txtBackup.Text = sfd.FileName
   End Sub
@@ -369,13 +364,15 @@ Partial Public Class frmMain
       da = New SQLiteDataAdapter(sSQL, cnl)
       da.Fill(ds, "Recent")
       dvE = ds.Tables(0).DefaultView
-      ' With no rows the total label keeps its previous text; only the record count is updated.
+      ' With no rows the total label is cleared.
       If dvE.Count > 0 Then
         If chkSum.Value = True Then
           dblTotal.Text = FormatCurrency(CalcTotal(), , , , )
         Else
           dblTotal.Text = ""
         End If
+      Else
+        dblTotal.Text = ""
       End If
       dblRecords.Text = dvE.Count.ToString
       DataGrid.DataSource = dvE

@@ -79,7 +79,7 @@ Partial Public Class frmMain
             .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         End With
         DataGrid.Columns.Add(cCurCol)
-        iTot -= col.Width
+        iTot -= cCurCol.Width
         cCurCol = New DevComponents.DotNetBar.Controls.DataGridViewCheckBoxXColumn
         With cCurCol
             .Name = "TaxDed"
@@ -89,7 +89,7 @@ Partial Public Class frmMain
             .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         End With
         DataGrid.Columns.Add(cCurCol)
-        iTot -= col.Width
+        iTot -= cCurCol.Width
         col = New DataGridViewTextBoxColumn
         With col
             .Name = "Note"
@@ -386,7 +386,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cmdExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExport.Click
-        Dim newSW As StreamWriter
+        Dim newSW As StreamWriter = Nothing
         Dim s, sDelim, t, strNote As String
         Dim iCnt As Int32
         s = ""
@@ -416,18 +416,16 @@ Partial Public Class frmMain
                     s = dvE(iCnt).Item("DatePaid").ToString.Trim + sDelim
                     ' FormatCurrency uses the current culture. In en-US, 1234.5 becomes $1,234.50
                     ' and -12.5 becomes ($12.50).
-                    s += FormatCurrency(dvE(iCnt).Item("Amount").ToString.Trim) + sDelim
-                    s += dvE(iCnt).Item("Category").ToString.Trim + sDelim
-                    s += dvE(iCnt).Item("Description").ToString.Trim + sDelim
-                    s += dvE(iCnt).Item("Business").ToString.Trim + sDelim
-                    s += dvE(iCnt).Item("TaxDed").ToString.Trim + sDelim
-                    ' CrLf pairs are removed so that each record stays on one line of the file.
-                    strNote = dvE(iCnt).Item("Note").ToString.Trim.Replace(ControlChars.CrLf, "")
-                    s += strNote
+                    s += CsvField(FormatCurrency(dvE(iCnt).Item("Amount").ToString.Trim), sDelim) + sDelim
+                    s += CsvField(dvE(iCnt).Item("Category").ToString.Trim, sDelim) + sDelim
+                    s += CsvField(dvE(iCnt).Item("Description").ToString.Trim, sDelim) + sDelim
                     ' Boolean columns come out as True/False text. They are written as Yes or
                     ' blank.
-                    s = s.Replace("True", "Yes")
-                    s = s.Replace("False", "")
+                    s += dvE(iCnt).Item("Business").ToString.Trim.Replace("True", "Yes").Replace("False", "") + sDelim
+                    s += dvE(iCnt).Item("TaxDed").ToString.Trim.Replace("True", "Yes").Replace("False", "") + sDelim
+                    ' CrLf pairs are removed so that each record stays on one line of the file.
+                    strNote = dvE(iCnt).Item("Note").ToString.Trim.Replace(ControlChars.CrLf, "")
+                    s += CsvField(strNote, sDelim)
                     newSW.WriteLine(s)
                 Next
                 newSW.Close()
@@ -439,9 +437,19 @@ Partial Public Class frmMain
                 End If
             End If
         Catch ex As Exception
+            If newSW IsNot Nothing Then newSW.Close()
             ErrorMsg(ex.Message)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' A CSV field holding a comma or a quote is quoted, with its quotes doubled, so it stays one
+    ''' column; tab-delimited fields are written as they are.
+    ''' </summary>
+    Private Function CsvField(ByVal sField As String, ByVal sDelim As String) As String
+        If sDelim = "," AndAlso (sField.Contains(",") Or sField.Contains("""")) Then Return """" & sField.Replace("""", """""") & """"
+        Return sField
+    End Function
 #End Region
 
     Public Sub chkFilter_ValueChanged(sender As Object, e As EventArgs) Handles chkFilter.ValueChanged

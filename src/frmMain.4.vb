@@ -203,6 +203,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtRestore_ButtonCustom2Click(sender As Object, e As EventArgs) Handles txtRestore.ButtonCustom2Click
+        Dim bRestored As Boolean = False
         ' A blank path stops here, before the open connection is touched.
         If txtRestore.Text.Trim = "" Then
             ErrorMsg("No backup file selected!")
@@ -220,29 +221,28 @@ Partial Public Class frmMain
         SQLiteConnection.ClearAllPools()
         GC.Collect()
         GC.WaitForPendingFinalizers()
-        ' A failed delete is ignored; File.Copy then throws because it does not overwrite an
-        ' existing file.
+        ' The copy overwrites the database only once the backup has been read; a missing backup or
+        ' a locked database leaves it as it was.
         Try
-            System.IO.File.Delete(gsAppData + "\ezTracker.db3")
+            System.IO.File.Copy(txtRestore.Text, gsAppData + "\ezTracker.db3", True)
+            bRestored = True
         Catch ex As Exception
+            ErrorMsg(ex.Message)
         End Try
-
-        System.IO.File.Copy(txtRestore.Text, gsAppData + "\ezTracker.db3")
 
         ' The connection is reopened on the restored file before the history grid reloads from it.
         cnl.ConnectionString = "Data Source=" + gsAppData + "\ezTracker.db3;"
         cnl.Open()
-        InfoBox("Database restored from backup.")
+        If bRestored Then InfoBox("Database restored from backup.")
         LoadHist()
     End Sub
 
     Private Sub txtRestore_ButtonCustomClick(sender As Object, e As EventArgs) Handles txtRestore.ButtonCustomClick
         Dim open As New OpenFileDialog
         With open
-            ' If the dialog is cancelled, FileName keeps this default, and it still lands in
-            ' txtRestore.
+            ' A cancelled dialog leaves txtRestore as it was.
             .FileName = "ezTracker.bak"
-            .ShowDialog()
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
         End With
         txtRestore.Text = open.FileName
     End Sub

@@ -31,6 +31,9 @@ Public Class frmPayment
 		Dim cmd As New SQLiteCommand
 
         Dim dAmount As Double = 0
+		' Either grid is empty while no category or payment type exists yet.
+		If CatGrid.CurrentRow Is Nothing Then frmMain.ErrorMsg("No category selected!") : Exit Sub
+		If PayGrid.CurrentRow Is Nothing Then frmMain.ErrorMsg("No Payment Type selected") : Exit Sub
 		' Only ledger entries get a sign. SaveAuto stores the amount exactly as entered.
 		If bIsAuto = False Then
 			dAmount = dblAmount.Value
@@ -56,7 +59,7 @@ Public Class frmPayment
 					   IIf(chkBusiness.Checked = True, 1, 0) & "," & _
 						IIf(chkDeduct.Checked = True, 1, 0) & "," & _
 						 "@Note,'')"
-					.Parameters.AddWithValue("@Note", txtNote.Text.Trim.Replace("'", "") & vbCrLf)
+					.Parameters.AddWithValue("@Note", txtNote.Text.Trim.Replace("'", ""))
 				Else
 					.CommandText = "UPDATE Expenses SET DatePaid=@DatePaid," & _
 					 "CatUID=" & CatGrid.Rows(CatGrid.CurrentRow.Index).Cells(0).Value.ToString & "," & _
@@ -174,7 +177,7 @@ Public Class frmPayment
 			CatGrid.DataSource = dv
 
 		Catch ex As Exception
-
+			frmMain.ErrMsg(ex)
 		End Try
 
 		cmd.Dispose()
@@ -217,6 +220,7 @@ Public Class frmPayment
 			PayGrid.Columns.Add(col)
 			PayGrid.DataSource = dv
 		Catch ex As Exception
+			frmMain.ErrMsg(ex)
 		End Try
 		cmd.Dispose()
 	End Sub

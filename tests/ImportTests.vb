@@ -77,11 +77,23 @@ Public Class ImportTests
 
                    StartProgram(sFolder)
                    OnDialog = Sub(f)
-                                  oCatShown = DirectCast(f, frmImport).cboCat.Text & "|" & DirectCast(f, frmImport).cboPay.Text
-                                  f.Close()
+                                  If TypeOf f Is frmImport Then
+                                      oCatShown = DirectCast(f, frmImport).cboCat.Text & "|" & DirectCast(f, frmImport).cboPay.Text
+                                      DirectCast(f, frmImport).ButtonX1.PerformClick()
+                                      f.Close()
+                                  Else
+                                      ' the cleared editors of the opened rules form add a rule
+                                      Dim fk As frmKeyWords = DirectCast(f, frmKeyWords)
+                                      fk.txtKeyWord.Text = "COFFEE"
+                                      fk.cboCat.Text = "Fuel"
+                                      fk.cboPay.Text = "Cash"
+                                      fk.cmdSaveCat.PerformClick()
+                                      fk.cmdClose.PerformClick()
+                                  End If
                               End Sub
                    Forms.frmMain.ButtonX3.PerformClick()
                    Assert.Equal("Office|Visa", oCatShown)
+                   Assert.Equal("COFFEE|SHELL|STAPLES", Scalar("SELECT group_concat(KeyWord,'|') FROM (SELECT KeyWord FROM KeyWords ORDER BY KeyWord)"))
                End Sub)
     End Sub
 

@@ -24,6 +24,13 @@ Public Class LedgerTests
         Dim bCleared As Boolean
         UI.Run(Sub()
                    StartProgram()
+                   ' with no categories yet the entry is refused
+                   OnDialog = Sub(f)
+                                  DirectCast(f, frmPayment).cmdSaveExp.PerformClick()
+                                  DirectCast(f, frmPayment).cmdClose.PerformClick()
+                              End Sub
+                   Forms.frmMain.cmdNew.PerformClick()
+                   Assert.Equal({"No category selected!"}, Messages.ToArray)
                    AddSampleData()
                    OnDialog = Sub(f)
                                   Dim p As frmPayment = DirectCast(f, frmPayment)
@@ -94,8 +101,14 @@ Public Class LedgerTests
         Dim bReopened As Boolean
         UI.Run(Sub()
                    StartProgram()
-                   AddSampleData()
                    With Forms.frmMain
+                       ' on an empty ledger the dialog Sets without dates and opens again
+                       OnDialog = Sub(f) DirectCast(f, frmFilter).Save.PerformClick()
+                       .cmdFilter.PerformClick()
+                       .cmdFilter.PerformClick()
+                       Assert.Equal("", gsFilter)
+                       AddSampleData()
+
                        ' the switch turned on with no saved filter opens the dialog
                        OnDialog = Sub(f)
                                       Dim ff As frmFilter = DirectCast(f, frmFilter)
@@ -223,7 +236,9 @@ Public Class LedgerTests
         UI.Run(Sub()
                    StartProgram()
                    AddSampleData()
+                   Exec("UPDATE Expenses SET Amount=-1234.5, Note='Shell, ""V-Power""' WHERE Note='Shell station'")
                    With Forms.frmMain
+                       .LoadHist()
                        .chkOpen.Checked = False
                        sFileName = sCsv
                        .cmdExport.PerformClick()
@@ -239,6 +254,7 @@ Public Class LedgerTests
         Assert.Equal("Date,Amount,Category,Type,Business,Tax Ded,Note", lines(0))
         Assert.Equal("2026/02/20,$500.00,Fuel,Visa,,,Refund", lines(1))
         Assert.Equal("2026/01/10,($120.50),Office,Visa,Yes,,Printer paper", lines(3))
+        Assert.Equal("2026/01/05,""($1,234.50)"",Fuel,Cash,,,""Shell, """"V-Power""""""", lines(4))
         Assert.Equal("2026/02/03" & vbTab & "($60.00)" & vbTab & "Office" & vbTab & "Cash" & vbTab & vbTab & "Yes" & vbTab & "Desk lamp", File.ReadAllLines(sTxt)(2))
         Assert.Equal(2, Messages.Where(Function(m) m = "Saved...").Count)
     End Sub

@@ -106,6 +106,13 @@ Public Class ReportTests
                                      "SUB-TOTAL: ($30.00)",
                                      "TOTAL: $249.50",
                                      "Page: 1"}, asText.SkipWhile(Function(l) Not l.StartsWith("Date ")).ToArray)
+
+                       ' rows down to the foot of the page put the closing lines on the next one
+                       For i As Integer = 1 To 42
+                           Exec("INSERT INTO Expenses(DatePaid,CatUID,PayUID,Amount,Business,TaxDed,Note,Imported) VALUES('2026/02/11',3,2,-1,0,0,'Ticket','')")
+                       Next
+                       asText = Lines(Print())
+                       Assert.Equal({"Page: 1", "SUB-TOTAL: ($72.00)", "TOTAL: $207.50", "Page: 2"}, asText.Skip(asText.Length - 4).ToArray)
                    End With
                End Sub)
     End Sub
@@ -125,6 +132,20 @@ Public Class ReportTests
                        .radDetail.Checked = True
                        Assert.Equal("", Print())
                        Assert.Equal({"Invalid date range selected!", "No records found that match report parameters!", "No records found that match report parameters!"}, Messages.ToArray)
+
+                       ' without the logo beside the program each report says why it is not written
+                       Dim sLogo As String = Path.Combine(Application.StartupPath, "logo.png")
+                       .chkBusiness.Checked = False
+                       .radInclude.Checked = True
+                       File.Move(sLogo, sLogo & ".away")
+                       Try
+                           Print()
+                           .radSummary.Checked = True
+                           Print()
+                       Finally
+                           File.Move(sLogo & ".away", sLogo)
+                       End Try
+                       Assert.Equal(5, Messages.Count)
                    End With
                End Sub)
     End Sub

@@ -79,6 +79,13 @@ Public Class SystemTests
                                  "This will restore your database from the selected" & vbCrLf & "backup file - ALL EXISTING DATA WILL BE LOST!" & vbCrLf & "Continue?",
                                  "This will restore your database from the selected" & vbCrLf & "backup file - ALL EXISTING DATA WILL BE LOST!" & vbCrLf & "Continue?",
                                  "Database restored from backup."}, Messages.ToArray)
+
+                   ' a backup that is not there leaves the database as it was
+                   Messages.Clear()
+                   Forms.frmMain.txtRestore.Text = sBackup & ".gone"
+                   ClickButtonCustom(Forms.frmMain.txtRestore, "Go")
+                   Assert.Equal(2, Messages.Count)
+                   Assert.Equal(4L, Scalar("SELECT COUNT(*) FROM Expenses"))
                End Sub)
     End Sub
 
