@@ -69,7 +69,7 @@ Public Module MainModule
             giCatUID = CInt(rd("CatUID"))
             giPayUID = CInt(rd("PayUID"))
 
-            ' the filter's switches as frmFilter and _FormClosing left them
+            ' the filter's switches as frmFilter and frmMain_FormClosing left them
             gbDateRange = (gsStartDate <> "")
             gbCategory = (giCatUID <> 0)
             gbPayType = (giPayUID <> 0)

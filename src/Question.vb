@@ -6,12 +6,12 @@ Public Class Question
     Public bYes As Boolean
     Public bCaution As Boolean
 
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdYes.Click
+    Private Sub cmdYes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdYes.Click
         bYes = True
         Me.Close()
     End Sub
 
-    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNo.Click
+    Private Sub cmdNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNo.Click
         bYes = False
         Me.Close()
     End Sub

@@ -203,7 +203,7 @@ Public Class frmImport
     End Sub
 
 
-    Private Sub cmdOpenScan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFile.ButtonCustomClick
+    Private Sub txtFile_ButtonCustomClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFile.ButtonCustomClick
 
         Dim oFile As New OpenFileDialog
 
@@ -427,7 +427,7 @@ Public Class frmImport
         Me.Close()
     End Sub
 
-    Private Sub ButtonX3_Click(sender As System.Object, e As System.EventArgs) Handles cmdImport.Click
+    Private Sub cmdImport_Click(sender As System.Object, e As System.EventArgs) Handles cmdImport.Click
 
         ' Both defaults must be chosen, since ParseIt falls back to them for any note that matches
         ' no rule.

@@ -2,7 +2,7 @@ Imports System.Data.SQLite
 
 Public Class frmImportDates
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmImportDates_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sql As String
         Dim cmd As New SQLiteCommand
         Dim da As SQLiteDataAdapter

@@ -183,7 +183,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub Save_Click(sender As Object, e As EventArgs) Handles cmdFilter.Click
+    Private Sub cmdFilter_Click(sender As Object, e As EventArgs) Handles cmdFilter.Click
         frmFilter.ShowDialog()
     End Sub
 

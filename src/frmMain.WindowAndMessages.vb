@@ -9,7 +9,7 @@ Imports DevComponents.DotNetBar.Metro.ColorTables
 Partial Public Class frmMain
   Inherits DevComponents.DotNetBar.Metro.MetroForm
 
-  Private Sub _FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+  Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     'save our current window state, theme, default cat/type in the db so we can 
     'reset on reload
     Dim cm As New SQLiteCommand
@@ -94,7 +94,7 @@ Partial Public Class frmMain
     End Try
   End Sub
 
-  Private Sub _Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Dim themes As MetroColorGeneratorParameters() = MetroColorGeneratorParameters.GetAllPredefinedThemes()
     Dim expTheme As String = gsAppTheme
     Dim item As ButtonItem, theme As MetroColorGeneratorParameters
@@ -191,7 +191,7 @@ Partial Public Class frmMain
     End Select
   End Sub
 
-  Private Sub cmdBackUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBackup.ButtonCustom2Click
+  Private Sub txtBackup_ButtonCustom2Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBackup.ButtonCustom2Click
     Dim bProceed As Boolean = True
     Dim sBackupFile As String
     Dim sDBFile As String = gsAppData & "\" & "ezTracker.db3"

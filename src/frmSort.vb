@@ -20,7 +20,7 @@ Public Class frmSort
         frmMain.LoadHist()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnUp.Click
+    Private Sub btnUp_Click(sender As Object, e As EventArgs) Handles btnUp.Click
         ' Index 0, or no selection (-1), leaves the list unchanged.
         If ListBox1.SelectedIndex > 0 Then
             Dim newIndex As Integer = ListBox1.SelectedIndex - 1
@@ -36,7 +36,7 @@ Public Class frmSort
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnDown.Click
+    Private Sub btnDown_Click(sender As Object, e As EventArgs) Handles btnDown.Click
         If ListBox1.SelectedIndex >= 0 AndAlso ListBox1.SelectedIndex < ListBox1.Items.Count - 1 Then
             ' Inserting two below leaves the original at its index. From 0: the copy goes to 2,
             ' index 0 is removed, and the copy ends at 1.
