@@ -98,7 +98,7 @@ Public Class PDFReport
         Dim iRow As Integer = 0
         Dim iPageNum As Integer = 0
         Dim j As Integer = 130
-        Dim iFont As BaseFont
+        Dim f_line As BaseFont
         Dim sline As String
         Dim iTopMargin As Integer = 750
         Dim strFile As String = GetTmpFileName()
@@ -203,21 +203,21 @@ Public Class PDFReport
                         ' A row whose label is exactly "Total:" is drawn bold, with a rule and 6
                         ' extra points above it, unless it is the first row on the page.
                         If cvdv.Item(i)(0).ToString = "Total:" Then
-                            iFont = f_cb
+                            f_line = f_cb
                             If iRow <> 0 Then
                                 DrawLine(cb, j + 40, iTopMargin + 8, 430)
                                 iTopMargin = iTopMargin - 6
                             End If
                         Else
-                            iFont = f_cn
+                            f_line = f_cn
                         End If
 
                         sline = cvdv.Item(i)(0).ToString
-                        write(cb, sline, j + 40, iTopMargin, iFont, 10, False)
+                        write(cb, sline, j + 40, iTopMargin, f_line, 10, False)
 
                         sline = FormatCurrency(cvdv.Item(i)(1).ToString)
 
-                        write(cb, sline, j + 300, iTopMargin, iFont, 10, True)
+                        write(cb, sline, j + 300, iTopMargin, f_line, 10, True)
 
                         ' Rows labelled as totals are not added again.
                         If cvdv.Item(i)(0).ToString <> "Total:" Then dTotal = dTotal + sline
@@ -313,7 +313,7 @@ Public Class PDFReport
         Dim iline As Integer
         Dim iPages As Double
         Dim iCol As Integer = 130
-        Dim iFont As BaseFont
+        Dim f_line As BaseFont
         Dim sline, strCat As String
         Dim iTopMargin As Integer = 500
         Dim strFile As String = GetTmpFileName()

@@ -92,16 +92,16 @@ Public Class frmFilter
     ''' </summary>
     Private Sub FindPay(sender As System.Object, e As System.EventArgs) Handles txtPayFind.TextChanged
         Dim i As Integer
-        Dim sCat As String
+        Dim sPay As String
         Dim sFind As String
 
         sFind = Me.txtPayFind.Text.Trim.ToUpper
 
         For i = 0 To PayGrid.RowCount - 1
             PayGrid.CurrentCell = Me.PayGrid.Rows(i).Cells(1)
-            sCat = PayGrid.CurrentRow.Cells(1).Value.ToString.ToUpper
+            sPay = PayGrid.CurrentRow.Cells(1).Value.ToString.ToUpper
 
-            If sCat.IndexOf(sFind) <> -1 Then
+            If sPay.IndexOf(sFind) <> -1 Then
                 Exit For
             End If
 
@@ -443,7 +443,7 @@ Public Class frmFilter
     ''' Recolors button symbols and switch off colours to the style base colour. It looks only at
     ''' the form's own controls and one level inside each PanelEx.
     ''' </summary>
-    Public Sub SetBntColor()
+    Public Sub SetBtnColor()
         Dim btn As DevComponents.DotNetBar.ButtonX
         Dim co As System.Windows.Forms.Control
         Dim cb As DevComponents.DotNetBar.Controls.SwitchButton

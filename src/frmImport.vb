@@ -533,7 +533,7 @@ Public Class frmImport
     ''' </summary>
     Private Sub ParseIt(ByVal sNote As String)
         Dim i As Integer
-        Dim sTemp As String = ""
+        Dim sKeyWord As String = ""
 
         ' set defaults
         lCatUID = cboCat.SelectedValue
@@ -547,10 +547,10 @@ Public Class frmImport
 
         If frmKeyWords.dDV.Count > 0 Then
             For i = 0 To frmKeyWords.dDV.Count - 1
-                sTemp = frmKeyWords.dDV(i).Item(1).ToString.ToUpper
+                sKeyWord = frmKeyWords.dDV(i).Item(1).ToString.ToUpper
                 ' Case-insensitive substring test; the first rule in dDV order that matches wins,
                 ' for example rule "SHELL" matches "Shell Oil 1234".
-                If Not sNote.ToUpper.IndexOf(sTemp) = -1 Then
+                If Not sNote.ToUpper.IndexOf(sKeyWord) = -1 Then
                     lCatUID = frmKeyWords.dDV(i).Item(2)
                     lPayUID = frmKeyWords.dDV(i).Item(3)
                     sBusiness = frmKeyWords.dDV(i).Item(4).ToString
@@ -573,7 +573,7 @@ Public Class frmImport
     ''' Recolors button symbols to the current metro base color, looking only at form-level controls
     ''' and one level inside PanelEx panels.
     ''' </summary>
-    Public Sub SetBntColor()
+    Public Sub SetBtnColor()
 
         Dim obj, obj2 As Control
         Dim objButton As DevComponents.DotNetBar.ButtonX
@@ -617,7 +617,7 @@ Public Class frmImport
 
         Dim bGood As Boolean = True
         Dim iID As Integer = 0
-        Dim sWord As String = ""
+        Dim sSQL As String = ""
 
         ' check for valid data first
         '---valid category selected?
@@ -643,12 +643,12 @@ Public Class frmImport
         End If
 
         If bGood Then
-            sWord = "SELECT WordUID FROM KeyWords WHERE KeyWord=@KeyWord LIMIT 1"
+            sSQL = "SELECT WordUID FROM KeyWords WHERE KeyWord=@KeyWord LIMIT 1"
             Try
                 With cmd
                     .Connection = cnl
                     .CommandType = CommandType.Text
-                    .CommandText = sWord
+                    .CommandText = sSQL
                     ' The lookup uses the same trimmed, apostrophe-free keyword that the insert
                     ' stores, so exact duplicates are caught.
                     .Parameters.AddWithValue("@KeyWord", txtKeyWord.Text.Trim.Replace("'", ""))

@@ -73,7 +73,7 @@ Public Class frmImportDates
     ''' <summary>
     ''' Only direct children of the form are recolored; buttons inside containers keep their color.
     ''' </summary>
-    Public Sub SetBntColor()
+    Public Sub SetBtnColor()
         Dim btnc As DevComponents.DotNetBar.ButtonX
         For Each ctrl As Control In Me.Controls
             If TypeOf (ctrl) Is DevComponents.DotNetBar.ButtonX Then

@@ -205,13 +205,13 @@ Public Class frmKeyWords
             LoadKeyWords()
         End If
     End Sub
-    Public Sub SetBntColor()
-        Dim bntCtl As DevComponents.DotNetBar.ButtonX
+    Public Sub SetBtnColor()
+        Dim btnCtl As DevComponents.DotNetBar.ButtonX
         ' Only controls placed directly on the form are visited.
         For Each ctl As Control In Controls
             If TypeOf ctl Is DevComponents.DotNetBar.ButtonX Then
-                bntCtl = ctl
-                bntCtl.SymbolColor = frmMain.StyleManager1.MetroColorParameters.BaseColor
+                btnCtl = ctl
+                btnCtl.SymbolColor = frmMain.StyleManager1.MetroColorParameters.BaseColor
             End If
         Next
     End Sub

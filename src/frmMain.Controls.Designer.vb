@@ -73,5 +73,5 @@ Partial Class frmMain
     Friend WithEvents radDetail As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents radSummary As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents radDeposits As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents dblTotal As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents PanelTotal As DevComponents.DotNetBar.PanelEx
 End Class

@@ -112,7 +112,7 @@ Partial Public Class frmMain
 #Region "Category"
     Private Sub LoadCatDataGrid()
         Dim SQL As String
-        Dim cn As System.Data.SQLite.SQLiteDataAdapter
+        Dim da As System.Data.SQLite.SQLiteDataAdapter
         Dim ds As New DataSet
         Dim dv As System.Data.DataView = Nothing
         Dim col As DataGridViewTextBoxColumn
@@ -124,8 +124,8 @@ Partial Public Class frmMain
         ' data in place.
         Try
             SQL = "SELECT CatUID, Category FROM Categories WHERE IsDeleted=0 ORDER BY Category COLLATE NOCASE"
-            cn = New SQLiteDataAdapter(SQL, cnl)
-            cn.Fill(ds, "Cats")
+            da = New SQLiteDataAdapter(SQL, cnl)
+            da.Fill(ds, "Cats")
             dv = ds.Tables(0).DefaultView
             ' Columns are rebuilt by hand and bound by DataPropertyName. Column 0 must stay the
             ' hidden key, because delete and save read Cells(0).
@@ -204,7 +204,7 @@ Partial Public Class frmMain
 #Region "Payment Types"
     Private Sub LoadPayDataGrid()
         Dim SQL As String
-        Dim cn As System.Data.SQLite.SQLiteDataAdapter
+        Dim da As System.Data.SQLite.SQLiteDataAdapter
         Dim ds As New DataSet
         Dim dv As System.Data.DataView = Nothing
         Dim col As DataGridViewTextBoxColumn
@@ -212,8 +212,8 @@ Partial Public Class frmMain
         iTot = CatGrid.Width - 4
         Try
             SQL = "SELECT TypeUID, Description FROM PaymentTypes WHERE IsDeleted=0 ORDER BY Description COLLATE NOCASE"
-            cn = New SQLiteDataAdapter(SQL, cnl)
-            cn.Fill(ds, "Types")
+            da = New SQLiteDataAdapter(SQL, cnl)
+            da.Fill(ds, "Types")
             dv = ds.Tables(0).DefaultView
             PayGrid.Columns.Clear()
             PayGrid.DataSource = Nothing
@@ -558,10 +558,10 @@ Partial Public Class frmMain
     Private Sub LoadSummary()
         Dim st, sql As String
         Dim q As String
-        Dim r As DataSet
+        Dim ds As DataSet
         Dim ok As Boolean
         Dim daR As SQLiteDataAdapter
-        r = New DataSet
+        ds = New DataSet
         sql = ""
         ok = True
         st = ""
@@ -644,8 +644,8 @@ Partial Public Class frmMain
                 ' to match.
                 daR.SelectCommand.Parameters.AddWithValue("@StartDate", Format(dtStart.Value, "yyyy/MM/dd"))
                 daR.SelectCommand.Parameters.AddWithValue("@EndDate", Format(dtEnd.Value, "yyyy/MM/dd"))
-                daR.Fill(r, "Recent")
-                dvR = r.Tables(0).DefaultView
+                daR.Fill(ds, "Recent")
+                dvR = ds.Tables(0).DefaultView
                 ' A failed query is swallowed and leaves dvR unchanged. An empty result replaces
                 ' dvR and shows a notice.
                 If dvR.Count < 1 Then

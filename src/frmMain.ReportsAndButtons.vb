@@ -190,9 +190,9 @@ Partial Public Class frmMain
     Private Sub chkSum_CheckedChanged(sender As Object, e As EventArgs) Handles chkSum.ValueChanged
         If chkSum.Value = True Then
             ' FormatCurrency uses the current culture's currency symbol and decimals.
-            dblTotal.Text = FormatCurrency(CalcTotal())
+            PanelTotal.Text = FormatCurrency(CalcTotal())
         Else
-            dblTotal.Text = ""
+            PanelTotal.Text = ""
 
         End If
     End Sub
@@ -249,7 +249,7 @@ Partial Public Class frmMain
 
     Private Sub SetBtnColors()
         Dim obj As Control
-        Dim Buttons As DevComponents.DotNetBar.ButtonX
+        Dim btn As DevComponents.DotNetBar.ButtonX
 
         ' Any exception stops recolouring at that point and is swallowed, so later controls keep
         ' their old colours.
@@ -258,26 +258,26 @@ Partial Public Class frmMain
             ' not reached.
             For Each obj In PanelExp.Controls
                 If TypeOf obj Is DevComponents.DotNetBar.ButtonX Then
-                    Buttons = DirectCast(obj, DevComponents.DotNetBar.ButtonX)
-                    Buttons.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
+                    btn = DirectCast(obj, DevComponents.DotNetBar.ButtonX)
+                    btn.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
                 End If
             Next
             For Each obj In PanelReports.Controls
                 If TypeOf obj Is DevComponents.DotNetBar.ButtonX Then
-                    Buttons = DirectCast(obj, DevComponents.DotNetBar.ButtonX)
-                    Buttons.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
+                    btn = DirectCast(obj, DevComponents.DotNetBar.ButtonX)
+                    btn.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
                 End If
             Next
             For Each obj In PanelCat.Controls
                 If TypeOf obj Is DevComponents.DotNetBar.ButtonX Then
-                    Buttons = DirectCast(obj, DevComponents.DotNetBar.ButtonX)
-                    Buttons.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
+                    btn = DirectCast(obj, DevComponents.DotNetBar.ButtonX)
+                    btn.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
                 End If
             Next
             For Each obj In PanelPay.Controls
                 If TypeOf obj Is DevComponents.DotNetBar.ButtonX Then
-                    Buttons = DirectCast(obj, DevComponents.DotNetBar.ButtonX)
-                    Buttons.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
+                    btn = DirectCast(obj, DevComponents.DotNetBar.ButtonX)
+                    btn.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
                 End If
             Next
             txtBackup.ButtonCustom.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
@@ -291,13 +291,13 @@ Partial Public Class frmMain
             tabHelp.SymbolColor = StyleManager1.MetroColorParameters.BaseColor
             chkSum.OffBackColor = StyleManager1.MetroColorParameters.BaseColor
             ' The dialog forms are recoloured too so they match the main form's base colour.
-            frmFilter.SetBntColor()
+            frmFilter.SetBtnColor()
 
-            frmImport.SetBntColor()
-            frmImportDates.SetBntColor()
-            frmKeyWords.SetBntColor()
-            frmPayment.SetBntColor()
-            frmSort.SetBntColor()
+            frmImport.SetBtnColor()
+            frmImportDates.SetBtnColor()
+            frmKeyWords.SetBtnColor()
+            frmPayment.SetBtnColor()
+            frmSort.SetBtnColor()
         Catch
         End Try
 

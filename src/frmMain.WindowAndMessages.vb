@@ -367,14 +367,14 @@ Partial Public Class frmMain
       ' With no rows the total label is cleared.
       If dvE.Count > 0 Then
         If chkSum.Value = True Then
-          dblTotal.Text = FormatCurrency(CalcTotal(), , , , )
+          PanelTotal.Text = FormatCurrency(CalcTotal(), , , , )
         Else
-          dblTotal.Text = ""
+          PanelTotal.Text = ""
         End If
       Else
-        dblTotal.Text = ""
+        PanelTotal.Text = ""
       End If
-      dblRecords.Text = dvE.Count.ToString
+      PanelRecords.Text = dvE.Count.ToString
       DataGrid.DataSource = dvE
       SetDates()
     Catch ex As Exception

@@ -53,8 +53,8 @@ Partial Class frmMain
         Me.chkSum = New DevComponents.DotNetBar.Controls.SwitchButton()
         Me.PB = New DevComponents.DotNetBar.Controls.ProgressBarX()
         Me.LabelX6 = New DevComponents.DotNetBar.LabelX()
-        Me.dblRecords = New DevComponents.DotNetBar.PanelEx()
-        Me.dblTotal = New DevComponents.DotNetBar.PanelEx()
+        Me.PanelRecords = New DevComponents.DotNetBar.PanelEx()
+        Me.PanelTotal = New DevComponents.DotNetBar.PanelEx()
         Me.cmdFilter = New DevComponents.DotNetBar.ButtonX()
         Me.ButtonX3 = New DevComponents.DotNetBar.ButtonX()
         Me.cmdSort = New DevComponents.DotNetBar.ButtonX()
@@ -607,8 +607,8 @@ Partial Class frmMain
         Me.PanelExp.Controls.Add(Me.chkSum)
         Me.PanelExp.Controls.Add(Me.PB)
         Me.PanelExp.Controls.Add(Me.LabelX6)
-        Me.PanelExp.Controls.Add(Me.dblRecords)
-        Me.PanelExp.Controls.Add(Me.dblTotal)
+        Me.PanelExp.Controls.Add(Me.PanelRecords)
+        Me.PanelExp.Controls.Add(Me.PanelTotal)
         Me.PanelExp.Controls.Add(Me.cmdFilter)
         Me.PanelExp.Controls.Add(Me.ButtonX3)
         Me.PanelExp.Controls.Add(Me.cmdSort)
@@ -679,38 +679,38 @@ Partial Class frmMain
         Me.LabelX6.Size = New System.Drawing.Size(45, 23)
         Me.LabelX6.TabIndex = 81
         Me.LabelX6.Text = "Records:"
-        'dblRecords
-        Me.dblRecords.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.dblRecords.CanvasColor = System.Drawing.SystemColors.Control
-        Me.dblRecords.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.dblRecords.DisabledBackColor = System.Drawing.Color.Empty
-        Me.dblRecords.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dblRecords.Location = New System.Drawing.Point(177, 604)
-        Me.dblRecords.Name = "dblRecords"
-        Me.dblRecords.Size = New System.Drawing.Size(58, 23)
-        Me.dblRecords.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.dblRecords.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
-        Me.dblRecords.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.dblRecords.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.dblRecords.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.dblRecords.Style.GradientAngle = 90
-        Me.dblRecords.TabIndex = 80
-        'dblTotal
-        Me.dblTotal.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.dblTotal.CanvasColor = System.Drawing.SystemColors.Control
-        Me.dblTotal.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.dblTotal.DisabledBackColor = System.Drawing.Color.Empty
-        Me.dblTotal.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dblTotal.Location = New System.Drawing.Point(730, 602)
-        Me.dblTotal.Name = "dblTotal"
-        Me.dblTotal.Size = New System.Drawing.Size(96, 26)
-        Me.dblTotal.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.dblTotal.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
-        Me.dblTotal.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.dblTotal.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.dblTotal.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.dblTotal.Style.GradientAngle = 90
-        Me.dblTotal.TabIndex = 79
+        'PanelRecords
+        Me.PanelRecords.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.PanelRecords.CanvasColor = System.Drawing.SystemColors.Control
+        Me.PanelRecords.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.PanelRecords.DisabledBackColor = System.Drawing.Color.Empty
+        Me.PanelRecords.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PanelRecords.Location = New System.Drawing.Point(177, 604)
+        Me.PanelRecords.Name = "PanelRecords"
+        Me.PanelRecords.Size = New System.Drawing.Size(58, 23)
+        Me.PanelRecords.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.PanelRecords.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.PanelRecords.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.PanelRecords.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.PanelRecords.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.PanelRecords.Style.GradientAngle = 90
+        Me.PanelRecords.TabIndex = 80
+        'PanelTotal
+        Me.PanelTotal.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PanelTotal.CanvasColor = System.Drawing.SystemColors.Control
+        Me.PanelTotal.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.PanelTotal.DisabledBackColor = System.Drawing.Color.Empty
+        Me.PanelTotal.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PanelTotal.Location = New System.Drawing.Point(730, 602)
+        Me.PanelTotal.Name = "PanelTotal"
+        Me.PanelTotal.Size = New System.Drawing.Size(96, 26)
+        Me.PanelTotal.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.PanelTotal.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.PanelTotal.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.PanelTotal.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.PanelTotal.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.PanelTotal.Style.GradientAngle = 90
+        Me.PanelTotal.TabIndex = 79
         'cmdFilter
         Me.cmdFilter.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.cmdFilter.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

@@ -10,9 +10,9 @@ Partial Public Class frmMain
     Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
     Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
     ''' <summary>
-    ''' dblRecords is a PanelEx, so a record count can only be shown in it as text.
+    ''' Shows the ledger's record count as text.
     ''' </summary>
-    Friend WithEvents dblRecords As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents PanelRecords As DevComponents.DotNetBar.PanelEx
     Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
     Friend WithEvents PB As DevComponents.DotNetBar.Controls.ProgressBarX
     Friend WithEvents radCSV As DevComponents.DotNetBar.CheckBoxItem

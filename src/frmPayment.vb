@@ -18,7 +18,7 @@ Public Class frmPayment
 		SetDataGridStyle(PayGrid, True)
 		SetCboLook(CatGrid)
 		SetCboLook(PayGrid)
-		SetBntColor()
+		SetBtnColor()
 		LoadCats()
         LoadPayTypes()
         ' With empty search text every name matches, since IndexOf("") is 0. So the first row
@@ -243,8 +243,8 @@ Public Class frmPayment
 		Dim sFind As String = txtPayFind.Text.Trim.ToUpper
 		For i As Integer = 0 To PayGrid.RowCount - 1
 			PayGrid.CurrentCell = PayGrid.Rows(i).Cells(1)
-			Dim sCat As String = PayGrid.CurrentRow.Cells(1).Value.ToString.ToUpper
-			If sCat.IndexOf(sFind) <> -1 Then
+			Dim sPay As String = PayGrid.CurrentRow.Cells(1).Value.ToString.ToUpper
+			If sPay.IndexOf(sFind) <> -1 Then
 				Exit For
 			End If
 		Next
@@ -257,7 +257,7 @@ Public Class frmPayment
 	''' <summary>
 	''' Button symbols follow the main form's metro base color.
 	''' </summary>
-	Public Sub SetBntColor()
+	Public Sub SetBtnColor()
 		For Each ctl As Control In Controls
 			If TypeOf (ctl) Is DevComponents.DotNetBar.ButtonX Then
 				Dim btn = DirectCast(ctl, DevComponents.DotNetBar.ButtonX)

@@ -53,16 +53,16 @@ Public Class frmSort
         End If
     End Sub
 
-    Public Sub SetBntColor()
-        Dim objBnt As DevComponents.DotNetBar.ButtonX
+    Public Sub SetBtnColor()
+        Dim objBtn As DevComponents.DotNetBar.ButtonX
         Dim ctl As Control
 
         ' Only the form's direct children are visited, so btnUp and btnDown inside PanelEx1 keep
         ' their color.
         For Each ctl In Me.Controls
             If TypeOf ctl Is DevComponents.DotNetBar.ButtonX Then
-                objBnt = ctl
-                objBnt.SymbolColor = frmMain.StyleManager1.MetroColorParameters.BaseColor
+                objBtn = ctl
+                objBtn.SymbolColor = frmMain.StyleManager1.MetroColorParameters.BaseColor
             End If
         Next
     End Sub

@@ -54,7 +54,7 @@ Public Class ImportTests
                    Forms.frmMain.ButtonX3.PerformClick()
                    Assert.Contains("Finished - 5 records imported.", Messages)
                    Assert.False(Forms.frmImport.Visible)
-                   Assert.Equal("9", Forms.frmMain.dblRecords.Text)
+                   Assert.Equal("9", Forms.frmMain.PanelRecords.Text)
                    Assert.Equal("2026/01/15|1|1|-35.1|0|1|" & sToday, Imported("SHELL OIL 123"))
                    Assert.Equal("2026/01/16|2|2|-80.0|1|0|" & sToday, Imported("Staples store"))
                    Assert.Equal("2026/01/17|2|2|-4.5|0|0|" & sToday, Imported("Coffee shop"))
@@ -200,7 +200,7 @@ Public Class ImportTests
                    Forms.frmMain.ButtonX3.PerformClick()
                    Assert.Equal({"No date selected!", "Delete records imported on 2026/03/01?", "Finished"}, Messages.ToArray)
                    Assert.Equal("b", Scalar("SELECT group_concat(Note) FROM Expenses WHERE Imported<>''"))
-                   Assert.Equal("5", Forms.frmMain.dblRecords.Text)
+                   Assert.Equal("5", Forms.frmMain.PanelRecords.Text)
                End Sub)
     End Sub
 End Class

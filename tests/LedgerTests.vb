@@ -10,11 +10,11 @@ Public Class LedgerTests
                    AddSampleData()
                    With Forms.frmMain
                        Assert.Equal("Refund", FirstNote())
-                       Assert.Equal("4", .dblRecords.Text)
+                       Assert.Equal("4", .PanelRecords.Text)
                        .chkSum.Value = True
-                       Assert.Equal(FormatCurrency(279.5), .dblTotal.Text)
+                       Assert.Equal(FormatCurrency(279.5), .PanelTotal.Text)
                        .chkSum.Value = False
-                       Assert.Equal("", .dblTotal.Text)
+                       Assert.Equal("", .PanelTotal.Text)
                    End With
                End Sub)
     End Sub
@@ -47,7 +47,7 @@ Public Class LedgerTests
                    Forms.frmMain.cmdNew.PerformClick()
                    Assert.True(bCleared)
                    Assert.Contains("Saved...", Messages)
-                   Assert.Equal("5", Forms.frmMain.dblRecords.Text)
+                   Assert.Equal("5", Forms.frmMain.PanelRecords.Text)
                    Assert.Equal("2026/03/01|2|2|-25.5|1|0", Scalar("SELECT DatePaid||'|'||CatUID||'|'||PayUID||'|'||Amount||'|'||Business||'|'||TaxDed FROM Expenses WHERE Note LIKE 'Pens%'"))
                End Sub)
     End Sub
@@ -90,7 +90,7 @@ Public Class LedgerTests
                        bAnswerYes = True
                        .cmdDelete.PerformClick()
                        Assert.Contains("2 record(s) deleted.", Messages)
-                       Assert.Equal("2", .dblRecords.Text)
+                       Assert.Equal("2", .PanelRecords.Text)
                        Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM Expenses WHERE Note IN ('Refund','Printer paper')"))
                    End With
                End Sub)
@@ -117,7 +117,7 @@ Public Class LedgerTests
                                       ff.Save.PerformClick()
                                   End Sub
                        .chkFilter.Value = True
-                       Assert.Equal("2", .dblRecords.Text)
+                       Assert.Equal("2", .PanelRecords.Text)
                        Assert.True(.chkFilter.Value)
                        Assert.Equal(2, giCatUID)
 
@@ -130,13 +130,13 @@ Public Class LedgerTests
                        .cmdFilter.PerformClick()
                        Assert.True(bReopened)
                        Assert.False(.chkFilter.Value)
-                       Assert.Equal("4", .dblRecords.Text)
+                       Assert.Equal("4", .PanelRecords.Text)
 
                        gsFilter = "WHERE exp.Amount > 0"
                        .chkFilter.Value = True
-                       Assert.Equal("1", .dblRecords.Text)
+                       Assert.Equal("1", .PanelRecords.Text)
                        .chkFilter.Value = False
-                       Assert.Equal("4", .dblRecords.Text)
+                       Assert.Equal("4", .PanelRecords.Text)
                    End With
                End Sub)
     End Sub
@@ -172,7 +172,7 @@ Public Class LedgerTests
                    Assert.Contains("Invalid dates!", Messages)
                    Assert.Contains("WHERE (DatePaid >= '2026/01/01' AND DatePaid <= '2026/02/28') AND (Business=1 AND TaxDed=1)", gsFilter)
                    Assert.Contains("AND Instr(Upper(exp.Note),'O''NEIL') <> 0", gsFilter)
-                   Assert.Equal("1", Forms.frmMain.dblRecords.Text)
+                   Assert.Equal("1", Forms.frmMain.PanelRecords.Text)
 
                    ' opened again and Set unchanged it keeps AND; after a restart it keeps Options
                    OnDialog = Sub(f) DirectCast(f, frmFilter).Save.PerformClick()
@@ -197,7 +197,7 @@ Public Class LedgerTests
                    Forms.frmMain.cmdFilter.PerformClick()
                    Assert.Equal(vbCrLf & "WHERE Amount > 0", gsFilter)
                    Assert.Equal("Refund", FirstNote())
-                   Assert.Equal("1", Forms.frmMain.dblRecords.Text)
+                   Assert.Equal("1", Forms.frmMain.PanelRecords.Text)
                End Sub)
     End Sub
 

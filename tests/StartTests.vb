@@ -6,7 +6,7 @@ Public Class StartTests
                    Dim sFolder As String = gsAppData
                    With Forms.frmMain
                        Assert.Same(.tabExp, .TC.SelectedTab)
-                       Assert.Equal("0", .dblRecords.Text)
+                       Assert.Equal("0", .PanelRecords.Text)
                        Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM Expenses"))
                        .TC.SelectedTab = .tabUtils
                        .cmdAddCat.PerformClick()

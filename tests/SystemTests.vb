@@ -65,14 +65,14 @@ Public Class SystemTests
 
                        Exec("INSERT INTO Expenses(DatePaid,CatUID,PayUID,Amount,Business,TaxDed,Note,Imported) VALUES('2026/03/01',1,1,-5,0,0,'After backup','')")
                        .LoadHist()
-                       Assert.Equal("5", .dblRecords.Text)
+                       Assert.Equal("5", .PanelRecords.Text)
                        ClickButtonCustom(.txtRestore, "Go")
                        ClickButtonCustom(.txtRestore, "...")
                        Assert.Equal(sBackup, .txtRestore.Text)
                        ClickButtonCustom(.txtRestore, "Go")
                        bAnswerYes = True
                        ClickButtonCustom(.txtRestore, "Go")
-                       Assert.Equal("4", .dblRecords.Text)
+                       Assert.Equal("4", .PanelRecords.Text)
                        Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM Expenses WHERE Note='After backup'"))
                    End With
                    Assert.Equal({"Please select a drive/device first!", "Saved...", "Overwrite existing file?", "No backup file selected!",
@@ -133,7 +133,7 @@ Public Class SystemTests
                                   ff.Save.PerformClick()
                               End Sub
                    Forms.frmMain.cmdFilter.PerformClick()
-                   Assert.Equal("2", Forms.frmMain.dblRecords.Text)
+                   Assert.Equal("2", Forms.frmMain.PanelRecords.Text)
                    glCatUID = 2 : glPayUID = 1
                    Forms.frmMain.Close()
                    Assert.False(File.Exists(sLeftover))
@@ -143,7 +143,7 @@ Public Class SystemTests
                    StartProgram(sFolder)
                    With Forms.frmMain
                        Assert.True(.chkFilter.Value)
-                       Assert.Equal("2", .dblRecords.Text)
+                       Assert.Equal("2", .PanelRecords.Text)
                        Assert.Equal(2L, glCatUID)
                        Assert.True(gbPayType)
                    End With
