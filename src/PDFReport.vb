@@ -310,10 +310,7 @@ Public Class PDFReport
         Dim j As Integer
         Dim iRow As Integer = 0
         Dim iPageNum As Integer = 0
-        Dim iline As Integer
-        Dim iPages As Double
         Dim iCol As Integer = 130
-        Dim f_line As BaseFont
         Dim sline, strCat As String
         Dim iTopMargin As Integer = 500
         Dim strFile As String = GetTmpFileName()
@@ -326,12 +323,6 @@ Public Class PDFReport
 
         Try
             cviMaxRows = cvdv.Count - 1
-            iPages = cviMaxRows / 50
-            If iPages > 1 Then
-                If cviMaxRows Mod 50 > 0 Then iPages = iPages + 1
-            End If
-            iPages = CInt(iPages)
-
             ' Grouping column: 2 groups by category and 3 groups by payment type.
             If cvbCat = True Then
                 j = 2
@@ -420,7 +411,6 @@ Public Class PDFReport
                             ' iPageNum has already been incremented for the new page, so the page
                             ' just finished is iPageNum - 1. The cover page is not numbered.
                             cb.ShowTextAligned(0, "Page: " & CStr(iPageNum - 1), iCol, 8, 0)
-                            iline = iTopMargin - 12
                             cb.EndText()
                             document.NewPage()
                             iTopMargin = 585

@@ -94,7 +94,6 @@ Public Class frmImport
 
             DV = Nothing
             '----now rulecats
-            DV3 = New DataView
             DV3 = DS.Tables(0).DefaultView
 
             With cboRuleCat
@@ -149,7 +148,6 @@ Public Class frmImport
         Dim DV As DataView = Nothing
         Dim sSQL As String
         Dim DA As SQLite.SQLiteDataAdapter
-        Dim DV2 As DataView = Nothing
 
         Try
             sSQL = "SELECT TypeUID, Description FROM PaymentTypes WHERE IsDeleted=0 ORDER BY Description"
@@ -210,7 +208,7 @@ Public Class frmImport
         ' Cancelling keeps the previously loaded file and grid.
         oFile.Filter = "*.csv,*.txt|*.csv;*.txt|All files (*.*)|*.*" 'dialog filter
         If oFile.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
-        txtFile.Text = (oFile.FileName)
+        txtFile.Text = oFile.FileName
 
         If Not oFile.FileName = "" Then
             ClearCbos()

@@ -4,7 +4,6 @@ Public Class frmImportDates
 
     Private Sub frmImportDates_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sql As String
-        Dim cmd As New SQLiteCommand
         Dim da As SQLiteDataAdapter
         Dim ds As New DataSet
         Dim dv As DataView
@@ -12,12 +11,6 @@ Public Class frmImportDates
         ' One entry per import date, newest first; with no imports the list is empty and Rollback
         ' reports no date selected.
         sql = "SELECT DISTINCT Imported FROM Expenses ORDER BY Imported DESC"
-
-        With cmd
-            .Connection = cnl
-            .CommandType = CommandType.Text
-            .CommandText = sql
-        End With
 
         da = New SQLiteDataAdapter(sql, cnl)
         da.Fill(ds, "Dates")

@@ -116,8 +116,6 @@ Partial Public Class frmMain
         Dim ds As New DataSet
         Dim dv As System.Data.DataView = Nothing
         Dim col As DataGridViewTextBoxColumn
-        Dim iTot As Int32
-        iTot = CatGrid.Width - 4
         ' Reloading the category list always clears the shared new-record flag.
         bIsNew = False
         ' Fill runs before the grid is touched, so a failing query leaves the previous columns and
@@ -208,8 +206,6 @@ Partial Public Class frmMain
         Dim ds As New DataSet
         Dim dv As System.Data.DataView = Nothing
         Dim col As DataGridViewTextBoxColumn
-        Dim iTot As Int32
-        iTot = CatGrid.Width - 4
         Try
             SQL = "SELECT TypeUID, Description FROM PaymentTypes WHERE IsDeleted=0 ORDER BY Description COLLATE NOCASE"
             da = New SQLiteDataAdapter(SQL, cnl)

@@ -107,8 +107,6 @@ Partial Public Class frmMain
         item.CommandParameter = theme
         AddHandler item.Click, AddressOf ChangeMetroThemeExecuted
         cboThemes.Items.Add(theme.ThemeName)
-        If theme.ThemeName = expTheme Then
-        End If
       Next theme
       ' FindString returns -1 for an unknown saved theme, which leaves the combo empty; otherwise
       ' the selection change applies the theme.
@@ -307,11 +305,9 @@ Partial Public Class frmMain
 
     If cboThemes.SelectedIndex <> -1 Then
       Dim themeName As String = cboThemes.SelectedItem.ToString()
-      Dim themeParams As MetroColorGeneratorParameters
       For Each theme In themes
         If theme.ThemeName = themeName Then
-          themeParams = theme
-          StyleManager.MetroColorGeneratorParameters = themeParams
+          StyleManager.MetroColorGeneratorParameters = theme
           gsAppTheme = themeName
           Exit For
         End If
@@ -367,7 +363,7 @@ Partial Public Class frmMain
       ' With no rows the total label is cleared.
       If dvE.Count > 0 Then
         If chkSum.Value = True Then
-          PanelTotal.Text = FormatCurrency(CalcTotal(), , , , )
+          PanelTotal.Text = FormatCurrency(CalcTotal())
         Else
           PanelTotal.Text = ""
         End If
