@@ -81,7 +81,7 @@ Public Module MainModule
                 With frmMain
                     .StartPosition = FormStartPosition.Manual
                     .SetBounds(CInt(rd("Left")), CInt(rd("Top")), iWidth, CInt(rd("Height")))
-                    If CInt(rd("WindowState")) = 2 Then .WindowState = FormWindowState.Maximized
+                    If CInt(rd("WindowState")) = FormWindowState.Maximized Then .WindowState = FormWindowState.Maximized
                 End With
             End If
         End Using

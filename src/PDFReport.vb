@@ -140,34 +140,34 @@ Public Class PDFReport
                     'write the report title
                     sline = cvsTitle
                     cb.SetFontAndSize(f_cb, 14)
-                    ' Alignment 0 is left, 1 is centre and 2 is right. The labels end at x 300 and
+                    ' The labels end at x 300 and
                     ' the values start at x 310, giving two columns with a 10 point gap. The title
                     ' sits at y 350 (750 - 400), and the lines below step down 14 points each.
-                    cb.ShowTextAligned(1, sline, 300, iTopMargin - 400, 0)
+                    cb.ShowTextAligned(Element.ALIGN_CENTER, sline, 300, iTopMargin - 400, 0)
                     sline = "Start:"
-                    cb.ShowTextAligned(2, sline, 300, iTopMargin - 440, 0)
+                    cb.ShowTextAligned(Element.ALIGN_RIGHT, sline, 300, iTopMargin - 440, 0)
                     sline = cvsStart
-                    cb.ShowTextAligned(0, sline, 310, iTopMargin - 440, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, sline, 310, iTopMargin - 440, 0)
 
                     sline = "End:"
-                    cb.ShowTextAligned(2, sline, 300, iTopMargin - 454, 0)
+                    cb.ShowTextAligned(Element.ALIGN_RIGHT, sline, 300, iTopMargin - 454, 0)
                     sline = cvsEnd
-                    cb.ShowTextAligned(0, sline, 310, iTopMargin - 454, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, sline, 310, iTopMargin - 454, 0)
 
                     sline = "Business:"
-                    cb.ShowTextAligned(2, sline, 300, iTopMargin - 468, 0)
+                    cb.ShowTextAligned(Element.ALIGN_RIGHT, sline, 300, iTopMargin - 468, 0)
                     sline = cvsBusiness
-                    cb.ShowTextAligned(0, sline, 310, iTopMargin - 468, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, sline, 310, iTopMargin - 468, 0)
 
                     sline = "Tax Ded:"
-                    cb.ShowTextAligned(2, sline, 300, iTopMargin - 482, 0)
+                    cb.ShowTextAligned(Element.ALIGN_RIGHT, sline, 300, iTopMargin - 482, 0)
                     sline = cvsTaxDed
-                    cb.ShowTextAligned(0, sline, 310, iTopMargin - 482, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, sline, 310, iTopMargin - 482, 0)
 
                     sline = "Deposits & Credits:"
-                    cb.ShowTextAligned(2, sline, 300, iTopMargin - 482 - 14, 0)
+                    cb.ShowTextAligned(Element.ALIGN_RIGHT, sline, 300, iTopMargin - 482 - 14, 0)
                     sline = cvsCredits
-                    cb.ShowTextAligned(0, sline, 310, iTopMargin - 482 - 14, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, sline, 310, iTopMargin - 482 - 14, 0)
 
                     cb.EndText()
 
@@ -265,7 +265,7 @@ Public Class PDFReport
       ByVal X As Int32, ByVal Y As Int32, ByVal font As BaseFont, _
       ByVal Size As Int32, ByVal bRight As Boolean)
         cb.SetFontAndSize(font, Size)
-        cb.ShowTextAligned(Iif(bRight, 2, 0), Text, X, Y, 0)
+        cb.ShowTextAligned(IIf(bRight, Element.ALIGN_RIGHT, Element.ALIGN_LEFT), Text, X, Y, 0)
     End Sub
 
     ''' <summary>
@@ -358,31 +358,31 @@ Public Class PDFReport
                 'write the report title
                 sline = cvsTitle
                 cb.SetFontAndSize(f_cb, 14)
-                cb.ShowTextAligned(1, sline, 400, iTopMargin - 200, 0)
+                cb.ShowTextAligned(Element.ALIGN_CENTER, sline, 400, iTopMargin - 200, 0)
                 sline = "Start:"
-                cb.ShowTextAligned(2, sline, 400, iTopMargin - 240, 0)
+                cb.ShowTextAligned(Element.ALIGN_RIGHT, sline, 400, iTopMargin - 240, 0)
                 sline = cvsStart
-                cb.ShowTextAligned(0, sline, 410, iTopMargin - 240, 0)
+                cb.ShowTextAligned(Element.ALIGN_LEFT, sline, 410, iTopMargin - 240, 0)
 
                 sline = "End:"
-                cb.ShowTextAligned(2, sline, 400, iTopMargin - 254, 0)
+                cb.ShowTextAligned(Element.ALIGN_RIGHT, sline, 400, iTopMargin - 254, 0)
                 sline = cvsEnd
-                cb.ShowTextAligned(0, sline, 410, iTopMargin - 254, 0)
+                cb.ShowTextAligned(Element.ALIGN_LEFT, sline, 410, iTopMargin - 254, 0)
 
                 sline = "Business:"
-                cb.ShowTextAligned(2, sline, 400, iTopMargin - 268, 0)
+                cb.ShowTextAligned(Element.ALIGN_RIGHT, sline, 400, iTopMargin - 268, 0)
                 sline = cvsBusiness
-                cb.ShowTextAligned(0, sline, 410, iTopMargin - 268, 0)
+                cb.ShowTextAligned(Element.ALIGN_LEFT, sline, 410, iTopMargin - 268, 0)
 
                 sline = "Tax Ded:"
-                cb.ShowTextAligned(2, sline, 400, iTopMargin - 268 - 14, 0)
+                cb.ShowTextAligned(Element.ALIGN_RIGHT, sline, 400, iTopMargin - 268 - 14, 0)
                 sline = cvsTaxDed
-                cb.ShowTextAligned(0, sline, 410, iTopMargin - 268 - 14, 0)
+                cb.ShowTextAligned(Element.ALIGN_LEFT, sline, 410, iTopMargin - 268 - 14, 0)
 
                 sline = "Deposits & Credits:"
-                cb.ShowTextAligned(2, sline, 400, iTopMargin - 268 - 28, 0)
+                cb.ShowTextAligned(Element.ALIGN_RIGHT, sline, 400, iTopMargin - 268 - 28, 0)
                 sline = cvsCredits
-                cb.ShowTextAligned(0, sline, 410, iTopMargin - 268 - 28, 0)
+                cb.ShowTextAligned(Element.ALIGN_LEFT, sline, 410, iTopMargin - 268 - 28, 0)
 
                 cb.EndText()
 
@@ -410,7 +410,7 @@ Public Class PDFReport
                             cb.SetFontAndSize(f_cb, 8)
                             ' iPageNum has already been incremented for the new page, so the page
                             ' just finished is iPageNum - 1. The cover page is not numbered.
-                            cb.ShowTextAligned(0, "Page: " & CStr(iPageNum - 1), iCol, 8, 0)
+                            cb.ShowTextAligned(Element.ALIGN_LEFT, "Page: " & CStr(iPageNum - 1), iCol, 8, 0)
                             cb.EndText()
                             document.NewPage()
                             iTopMargin = 585
@@ -431,27 +431,27 @@ Public Class PDFReport
 
                     'date
                     sline = Format(CDate(cvdv.Item(i)(1).ToString), "MM/dd/yyyy")
-                    cb.ShowTextAligned(0, sline, iCol, iTopMargin, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, sline, iCol, iTopMargin, 0)
 
                     'category
                     sline = cvdv.Item(i)(2).ToString
-                    cb.ShowTextAligned(0, sline, iCol + 40, iTopMargin, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, sline, iCol + 40, iTopMargin, 0)
 
                     'tender
                     sline = cvdv.Item(i)(3).ToString
-                    cb.ShowTextAligned(0, sline, iCol + 172, iTopMargin, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, sline, iCol + 172, iTopMargin, 0)
 
                     'amount
                     sline = FormatCurrency(cvdv.Item(i)(4).ToString)
-                    cb.ShowTextAligned(2, sline, iCol + 330, iTopMargin, 0)
+                    cb.ShowTextAligned(Element.ALIGN_RIGHT, sline, iCol + 330, iTopMargin, 0)
 
                     'is business
                     sline = IIf(CBool(cvdv.Item(i)(5)), "Yes", "")
-                    cb.ShowTextAligned(0, sline, iCol + 340, iTopMargin, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, sline, iCol + 340, iTopMargin, 0)
 
                     'is tax ded
                     sline = IIf(CBool(cvdv.Item(i)(6)), "Yes", "")
-                    cb.ShowTextAligned(0, sline, iCol + 376, iTopMargin, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, sline, iCol + 376, iTopMargin, 0)
 
                     'notes
                     sline = cvdv.Item(i)(7).ToString
@@ -459,7 +459,7 @@ Public Class PDFReport
                     ' points used for the other fields.
                     sline = Left(sline, 124)
                     cb.SetFontAndSize(f_cb, 6)
-                    cb.ShowTextAligned(0, sline, iCol + 410, iTopMargin, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, sline, iCol + 410, iTopMargin, 0)
 
                     'sub-totals
                     sbtotal = sbtotal + CDbl(cvdv.Item(i).Item("Amount"))
@@ -475,8 +475,8 @@ Public Class PDFReport
                         If cvdv.Item(i + 1)(j).ToString <> strCat Then
                             cb.SetFontAndSize(f_cb, 8)
                             iTopMargin = iTopMargin - 2
-                            cb.ShowTextAligned(0, "SUB-TOTAL:", iCol + 172, iTopMargin, 0)
-                            cb.ShowTextAligned(2, FormatCurrency(sbtotal), iCol + 330, iTopMargin, 0)
+                            cb.ShowTextAligned(Element.ALIGN_LEFT, "SUB-TOTAL:", iCol + 172, iTopMargin, 0)
+                            cb.ShowTextAligned(Element.ALIGN_RIGHT, FormatCurrency(sbtotal), iCol + 330, iTopMargin, 0)
                             iTopMargin = iTopMargin - 14
                             sbtotal = 0
 
@@ -490,7 +490,7 @@ Public Class PDFReport
                 ' room left they go to a new page.
                 If iTopMargin < 43 Then
                     cb.SetFontAndSize(f_cb, 8)
-                    cb.ShowTextAligned(0, "Page: " & CStr(iPageNum), iCol, 8, 0)
+                    cb.ShowTextAligned(Element.ALIGN_LEFT, "Page: " & CStr(iPageNum), iCol, 8, 0)
                     cb.EndText()
                     document.NewPage()
                     iPageNum = iPageNum + 1
@@ -501,19 +501,19 @@ Public Class PDFReport
                 ' following row to compare against.
                 cb.SetFontAndSize(f_cb, 8)
                 iTopMargin = iTopMargin - 2
-                cb.ShowTextAligned(0, "SUB-TOTAL:", iCol + 172, iTopMargin, 0)
-                cb.ShowTextAligned(2, FormatCurrency(sbtotal), iCol + 330, iTopMargin, 0)
+                cb.ShowTextAligned(Element.ALIGN_LEFT, "SUB-TOTAL:", iCol + 172, iTopMargin, 0)
+                cb.ShowTextAligned(Element.ALIGN_RIGHT, FormatCurrency(sbtotal), iCol + 330, iTopMargin, 0)
                 iTopMargin = iTopMargin - 14
 
                 'draw line under total
                 DrawLine(cb, iCol, iTopMargin + 8, 780)
                 iTopMargin = iTopMargin - 12
                 cb.SetFontAndSize(f_cb, 8)
-                cb.ShowTextAligned(0, "TOTAL:", iCol + 172, iTopMargin, 0)
-                cb.ShowTextAligned(2, FormatCurrency(dTotal), iCol + 330, iTopMargin, 0)
+                cb.ShowTextAligned(Element.ALIGN_LEFT, "TOTAL:", iCol + 172, iTopMargin, 0)
+                cb.ShowTextAligned(Element.ALIGN_RIGHT, FormatCurrency(dTotal), iCol + 330, iTopMargin, 0)
 
                 ' On the last page iPageNum equals the number of data pages.
-                cb.ShowTextAligned(0, "Page: " & CStr(iPageNum), iCol, 8, 0)
+                cb.ShowTextAligned(Element.ALIGN_LEFT, "Page: " & CStr(iPageNum), iCol, 8, 0)
 
                 cb.EndText()
 
@@ -550,31 +550,31 @@ Public Class PDFReport
 
         'dates
         sline = "Date"
-        cb.ShowTextAligned(0, sline, left_margin, top_margin, 0)
+        cb.ShowTextAligned(Element.ALIGN_LEFT, sline, left_margin, top_margin, 0)
 
         'category
         sline = "Category"
-        cb.ShowTextAligned(0, sline, left_margin + 40, top_margin, 0)
+        cb.ShowTextAligned(Element.ALIGN_LEFT, sline, left_margin + 40, top_margin, 0)
 
         'tender
         sline = "Payment Type"
-        cb.ShowTextAligned(0, sline, left_margin + 172, top_margin, 0)
+        cb.ShowTextAligned(Element.ALIGN_LEFT, sline, left_margin + 172, top_margin, 0)
 
         'amount
         sline = "Amount"
-        cb.ShowTextAligned(0, sline, left_margin + 298, top_margin, 0)
+        cb.ShowTextAligned(Element.ALIGN_LEFT, sline, left_margin + 298, top_margin, 0)
 
         'is business
         sline = "Business"
-        cb.ShowTextAligned(0, sline, left_margin + 340, top_margin, 0)
+        cb.ShowTextAligned(Element.ALIGN_LEFT, sline, left_margin + 340, top_margin, 0)
 
         'is tax ded
         sline = "Tax Ded"
-        cb.ShowTextAligned(0, sline, left_margin + 376, top_margin, 0)
+        cb.ShowTextAligned(Element.ALIGN_LEFT, sline, left_margin + 376, top_margin, 0)
 
         'notes
         sline = "Note"
-        cb.ShowTextAligned(0, sline, left_margin + 410, top_margin, 0)
+        cb.ShowTextAligned(Element.ALIGN_LEFT, sline, left_margin + 410, top_margin, 0)
     End Sub
 
 End Class

@@ -241,7 +241,7 @@ Public Class frmImport
                 ' read the file in fields mode
                 TextFieldParser.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited
                 ' Only a .csv extension gives commas; every other file is read as tab-delimited.
-                TextFieldParser.SetDelimiters(IIf(sType = "CSV", ",", Chr(9)))
+                TextFieldParser.SetDelimiters(IIf(sType = "CSV", ",", vbTab))
 
                 ' read the first line with the headers
                 FileRow = TextFieldParser.ReadFields()

@@ -26,9 +26,9 @@ Partial Public Class frmMain
     If iTop < 1 Then iTop = 8 : iHeight = iHeight - 8
     If iLeft < 1 Then iLeft = 8 : iWidth = iWidth - 8
     If Me.WindowState = FormWindowState.Maximized Then
-      iState = 2
+      iState = FormWindowState.Maximized
     Else
-      iState = 0
+      iState = FormWindowState.Normal
     End If
 
     ' With the filter switch off, every saved filter value is cleared, so the next start loads all
