@@ -543,16 +543,16 @@ Public Class frmImport
         ' sides compare alike.
         sNote = sNote.Replace("'", "")
 
-        If frmKeyWords.dDV.Count > 0 Then
-            For i = 0 To frmKeyWords.dDV.Count - 1
-                sKeyWord = frmKeyWords.dDV(i).Item(1).ToString.ToUpper
-                ' Case-insensitive substring test; the first rule in dDV order that matches wins,
+        If frmKeyWords.dvKeyWords.Count > 0 Then
+            For i = 0 To frmKeyWords.dvKeyWords.Count - 1
+                sKeyWord = frmKeyWords.dvKeyWords(i).Item(1).ToString.ToUpper
+                ' Case-insensitive substring test; the first rule in dvKeyWords order that matches wins,
                 ' for example rule "SHELL" matches "Shell Oil 1234".
                 If Not sNote.ToUpper.IndexOf(sKeyWord) = -1 Then
-                    lCatUID = frmKeyWords.dDV(i).Item(2)
-                    lPayUID = frmKeyWords.dDV(i).Item(3)
-                    sBusiness = frmKeyWords.dDV(i).Item(4).ToString
-                    sTaxDed = frmKeyWords.dDV(i).Item(5).ToString
+                    lCatUID = frmKeyWords.dvKeyWords(i).Item(2)
+                    lPayUID = frmKeyWords.dvKeyWords(i).Item(3)
+                    sBusiness = frmKeyWords.dvKeyWords(i).Item(4).ToString
+                    sTaxDed = frmKeyWords.dvKeyWords(i).Item(5).ToString
                     Exit For
                 End If
             Next

@@ -1,7 +1,7 @@
 Imports System.Data.SQLite
 
 Public Class frmKeyWords
-    Public dDV As DataView
+    Public dvKeyWords As DataView
     Private bIsNew As Boolean = False
 
     Public Sub LoadCats()
@@ -71,12 +71,12 @@ Public Class frmKeyWords
         Try
             da = New SQLiteDataAdapter(sQRY, cnl)
             da.Fill(ds, "KeyWords")
-            dDV = ds.Tables(0).DefaultView
-            DataGrid.DataSource = dDV
+            dvKeyWords = ds.Tables(0).DefaultView
+            DataGrid.DataSource = dvKeyWords
             da.Dispose()
 
             ' With no rules at all, the form starts in new-rule mode.
-            If dDV.Count = 0 Then
+            If dvKeyWords.Count = 0 Then
                 bIsNew = True
                 cmdAddCat_Click(Nothing, Nothing)
             End If
@@ -90,12 +90,12 @@ Public Class frmKeyWords
         Try
             ' A rule chosen in the grid is edited, so the next save updates it.
             bIsNew = False
-            ' The grid is bound to dDV, so a grid row index addresses the same row in dDV.
-            cboCat.SelectedValue = dDV(DataGrid.CurrentRow.Index)(2)
-            cboPay.SelectedValue = dDV(DataGrid.CurrentRow.Index)(3)
-            txtKeyWord.Text = dDV(DataGrid.CurrentRow.Index)(1)
-            chkBusiness.Checked = dDV(DataGrid.CurrentRow.Index)(4)
-            chkTaxDed.Checked = dDV(DataGrid.CurrentRow.Index)(5)
+            ' The grid is bound to dvKeyWords, so a grid row index addresses the same row in dvKeyWords.
+            cboCat.SelectedValue = dvKeyWords(DataGrid.CurrentRow.Index)(2)
+            cboPay.SelectedValue = dvKeyWords(DataGrid.CurrentRow.Index)(3)
+            txtKeyWord.Text = dvKeyWords(DataGrid.CurrentRow.Index)(1)
+            chkBusiness.Checked = dvKeyWords(DataGrid.CurrentRow.Index)(4)
+            chkTaxDed.Checked = dvKeyWords(DataGrid.CurrentRow.Index)(5)
         Catch ex As Exception
         End Try
     End Sub
@@ -146,7 +146,7 @@ Public Class frmKeyWords
                             vbCrLf & "Business=@Business," & _
                             vbCrLf & "TaxDed=@TaxDed" & vbCrLf & _
                             "WHERE WordUID=@WordUID"
-                        .Parameters.AddWithValue("@WordUID", dDV(DataGrid.CurrentRow.Index)(0))
+                        .Parameters.AddWithValue("@WordUID", dvKeyWords(DataGrid.CurrentRow.Index)(0))
                     End If
                     ' Apostrophes are stripped and the text trimmed. The text box already forces
                     ' upper case, so "  O'NEIL " is stored as "ONEIL".
@@ -198,7 +198,7 @@ Public Class frmKeyWords
                 .Connection = cnl
                 .CommandType = CommandType.Text
                 .CommandText = "DELETE FROM KeyWords WHERE WordUID=@WordUID"
-                .Parameters.AddWithValue("@WordUID", dDV(DataGrid.CurrentRow.Index)(0))
+                .Parameters.AddWithValue("@WordUID", dvKeyWords(DataGrid.CurrentRow.Index)(0))
                 .ExecuteNonQuery()
             End With
             cmd.Dispose()

@@ -4,7 +4,7 @@ Partial Public Class frmMain
 
 #Region "Functions"
     Private Sub LoadDetail()
-        Dim b As Boolean
+        Dim ok As Boolean
         Dim da As SQLiteDataAdapter
         Dim ds As DataSet
         Dim sql As String
@@ -12,7 +12,7 @@ Partial Public Class frmMain
         s = ""
         ds = New DataSet
         sql = ""
-        b = True
+        ok = True
         where = ""
         If dtStart.Value <= dtEnd.Value Then
             ' The date test is a text comparison, so it follows calendar order only while DatePaid
@@ -20,9 +20,9 @@ Partial Public Class frmMain
             sql = sql + "WHERE (DatePaid >= '" & Format(dtStart.Value, "yyyy/MM/dd") & "' AND DatePaid <= '" & Format(dtEnd.Value, "yyyy/MM/dd") & "')"
         Else
             ErrorMsg("Invalid date(s)")
-            b = False
+            ok = False
         End If
-        If b Then
+        If ok Then
             If chkBusiness.Checked And chkDeduct.Checked Then
                 ' Switch on requires both flags on a row; switch off accepts either flag.
                 If sbAndOr.Value = True Then
@@ -64,7 +64,7 @@ Partial Public Class frmMain
                 sql = sql + " AND exp.Amount > 0"
             End If
         End If
-        If b Then
+        If ok Then
             s = "SELECT exp.ExpenseUID," + vbCrLf +
                 "exp.DatePaid," + vbCrLf +
                 "cat.Category," + vbCrLf +
